@@ -219,6 +219,15 @@ Module RMadule
         remind_advanexpenses
         remind_reorder
         BALANCES_reminder
+        INVOICE_BRITISH_logo_Ad
+        App
+        INVOICE_BRITISH
+        INVOICE_BALANCES
+        PROFIT_LOSS_NEW
+        AppAllrCal_ID
+        AppMinWeek_ID
+        ProductMov
+        GrAppCal_ID
     End Enum
     ''' <summary>
     ''' Fills cmbBox with MyList items from the "name" and "code" columns that strQuery returns,

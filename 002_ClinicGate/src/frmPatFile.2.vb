@@ -10,7 +10,7 @@ Partial Public Class frmPatFile
     Inherits System.Windows.Forms.Form
 
 #Region "Declarations"
-    Dim SelectQ As String, SCond As String, FLoad As Boolean, NameS%
+    Dim SelectQ As String
 
 #End Region
 

@@ -195,7 +195,7 @@ Partial Public Class frmPatFile
             .Columns(5).Visible = False
         End With
     End Sub
-    Private Sub gridResult_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub gridResult_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridResult.CellClick
         Dim I As Short
 
         Try
@@ -239,23 +239,23 @@ Partial Public Class frmPatFile
         txtLastName.Text = upper(txtLastName.Text)
 
     End Sub
-    Private Sub txtAddress1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAddress1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAddress1.Leave
         txtAddress1.Text = upper(txtAddress1.Text)
 
     End Sub
-    Private Sub txtState_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtState_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtState.Leave
         txtState.Text = upper(txtState.Text)
     End Sub
-    Private Sub txtCity_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCity_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCity.Leave
         txtCity.Text = upper(txtCity.Text)
     End Sub
-    Private Sub txtEmail_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEmail_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEmail.Leave
         txtEmail.Text = upper(txtEmail.Text)
     End Sub
     Private Sub txtMedication_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMedication.Leave
         txtMedication.Text = upper(txtMedication.Text)
     End Sub
-    Private Sub txtNotes_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtNotes_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNotes.Leave
         txtNotes.Text = upper(txtNotes.Text)
     End Sub
     Private Sub cmdClearPh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdClearPh.Click
@@ -268,7 +268,7 @@ Partial Public Class frmPatFile
         End Try
 
     End Sub
-    Private Sub Label29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label29.Click
         pPoss.Visible = False
         gridResult.Visible = False
 
@@ -278,7 +278,7 @@ Partial Public Class frmPatFile
     ''' Index 1 opens the insurance lookup screen as an MDI child of Main. Frm_Enum is set to this
     ''' screen first because closeallButNotThis is called with it.
     ''' </summary>
-    Private Sub cmbInsurance_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbInsurance_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbInsurance.SelectedIndexChanged
         If Me.cmbInsurance.SelectedIndex = 1 Then
             Frm_Enum = FormName.PatientFile
             closeallButNotThis(Me, Frm_Enum, True)
@@ -289,7 +289,7 @@ Partial Public Class frmPatFile
     ''' <summary>
     ''' Same pattern as the insurance combo, opening the referral screen.
     ''' </summary>
-    Private Sub cmbReferral_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbReferral_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbReferral.SelectedIndexChanged
         If Me.cmbReferral.SelectedIndex = 1 Then
             Frm_Enum = FormName.PatientFile
             closeallButNotThis(Me, Frm_Enum, True)
@@ -300,7 +300,7 @@ Partial Public Class frmPatFile
     ''' <summary>
     ''' Same pattern as the insurance combo, opening the groups screen.
     ''' </summary>
-    Private Sub cmbGroup_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbGroup_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGroup.SelectedIndexChanged
         If Me.cmbGroup.SelectedIndex = 1 Then
             Frm_Enum = FormName.PatientFile
             closeallButNotThis(Me, Frm_Enum, True)
@@ -321,7 +321,7 @@ Partial Public Class frmPatFile
         End If
     End Sub
 
-    Private Sub cmdgr_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdgr_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdgr.Click
         ReportState()
         Cursor = Cursors.WaitCursor
         ' Cleared first so a rejected selection leaves no filter from an earlier report.
@@ -358,14 +358,14 @@ Partial Public Class frmPatFile
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub PicAddNewEthnic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicAddNewEthnic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicAddNewEthnic.Click
         PnlEthnic.Visible = True
     End Sub
-    Private Sub PicAddNewDisease_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicAddNewDisease_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicAddNewDisease.Click
         PnlDisease.Visible = True
     End Sub
 
-    Private Sub Label56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label56.Click
         PnlEthnic.Visible = False
         txtEthnic.Text = ""
     End Sub
@@ -375,7 +375,7 @@ Partial Public Class frmPatFile
         txtdisease.Text = ""
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim ethnichere As ArrayList, inpArr As String, tempWord As String, tempinpArr As String, tempWordd As String, Sp() As String, Ethnic As String, tempEthnic As String, tempEthnic_1 As String, thisString As String
 
         ' Blank input and any apostrophe are refused before the database is read.

@@ -5,7 +5,7 @@ Partial Public Class frmPatFile
 
 #Region "Add/ Delete Genitic"
 
-    Private Sub PicDeleteEthnic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicDeleteEthnic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicDeleteEthnic.Click
         Dim gId As Integer = CInt(GetItemData(cmbGenitic, -1))
         ' An Integer compared with Nothing is compared with 0, so an id of 0 stops here without a
         ' prompt.
@@ -142,7 +142,7 @@ Partial Public Class frmPatFile
         End If
     End Sub
 
-    Private Sub PicDeleteDesease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PicDeleteDesease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicDeleteDesease.Click
         If clbDisease.CheckedItems.Count = 0 Then
             Err.SetError(Me.Label23, "Please check one at least to delete")
         Else

@@ -26,11 +26,11 @@ Public Class frmReport
         ' assigns it for an unmatched value, so the Database.Tables access after the Select would
         ' then raise a NullReferenceException.
         Select Case Gd_Report
-            Case RMadule.ReportsType.HospitalStructure
+            Case RMadule.ReportsType.HospitalStracture
                 crpt = New CrptHospitalStracture
                 myText = "Hospital Structure"
 
-            Case RMadule.ReportsType.CompanyDeposit
+            Case RMadule.ReportsType.Deposit
                 crpt = New CrptCompanyDeposit
                 myText = "Companies Deposit"
 
@@ -45,23 +45,23 @@ Public Class frmReport
                 myText = "Admissions Graph"
 
 
-            Case RMadule.ReportsType.AppBedAll
+            Case RMadule.ReportsType.AppointmentBed
                 crpt = New crptAppointmentBed
                 myText = "Admissions For Bed"
-            Case RMadule.ReportsType.AppRoomAll
+            Case RMadule.ReportsType.AppointmentRoom
                 crpt = New crptAppointmentRoom
                 myText = "Admissions For Rooms"
-            Case RMadule.ReportsType.AppBedDoc
+            Case RMadule.ReportsType.AppointmentDoctor
                 crpt = New crptAppointmentDoctor
                 myText = "Admissions For Bed"
-            Case RMadule.ReportsType.AppRoomDoc
+            Case RMadule.ReportsType.AppointmentDoctor1
                 crpt = New crptAppointmentDoctor2
                 myText = "Admissions For Rooms"
 
-            Case RMadule.ReportsType.AppBedPnt
+            Case RMadule.ReportsType.AppointmentPetientBed
                 crpt = New crptAppointmentPatientBed
                 myText = "Admissions For Bed By Patient"
-            Case RMadule.ReportsType.AppRoomPnt
+            Case RMadule.ReportsType.AppointmentPetientRoom
                 crpt = New crptAppointmentPatientRoom
                 myText = "Admissions For Room By Patient"
 
@@ -79,7 +79,7 @@ Public Class frmReport
             '**************************************************
             '-----------------Treatment ----------------
             '---------------------------------------------------
-            Case RMadule.ReportsType.Treatments
+            Case RMadule.ReportsType.Treatment
                 crpt = New crptTreatment
                 myText = "Charges' List"
 
@@ -95,18 +95,18 @@ Public Class frmReport
                 crpt = New crptTreatmentINC
                 myText = "Charges' List By Insurance"
 
-            Case RMadule.ReportsType.TreatmentspecGR
+            Case RMadule.ReportsType.Treatmentspec
                 crpt = New crptTreatmentspec
                 myText = "Charges' List By Speciality"
-            Case RMadule.ReportsType.Doctor_Stuff
+            Case RMadule.ReportsType.DoctorStuff
                 crpt = New crptDoctorStuff
                 myText = "Doctor & Stuff"
 
-            Case RMadule.ReportsType.Insurance
+            Case RMadule.ReportsType.InsuranceCompanies
                 crpt = New crptInsuranceCompanies
                 myText = "Insurances' List"
 
-            Case RMadule.ReportsType.Patientgroups
+            Case RMadule.ReportsType.PatientGroup
                 crpt = New crptPatientGroup
                 myText = "Patient Groups Details"
 
@@ -114,7 +114,7 @@ Public Class frmReport
                 crpt = New crptSpecialities
                 myText = "Specialities' List"
 
-            Case RMadule.ReportsType.SiteReferral
+            Case RMadule.ReportsType.Referral
                 crpt = New crptReferral
                 myText = "Referrals' List"
 
@@ -138,7 +138,7 @@ Public Class frmReport
                 crpt = New crptPatientMedical
                 myText = "Doctor & Stuff"
 
-            Case RMadule.ReportsType.Prescriptions
+            Case RMadule.ReportsType.Prescription
                 crpt = New crptPres
                 myText = "Prescription"
 
@@ -147,36 +147,36 @@ Public Class frmReport
             Case RMadule.ReportsType.App
                 crpt = New crptApp
                 myText = "Appointments"
-            Case RMadule.ReportsType.AppAll
+            Case RMadule.ReportsType.AppointmentAll
                 crpt = New crptAppointmentAll
                 myText = "Appointments By Doctor"
 
-            Case RMadule.ReportsType.AppDocPnt
+            Case RMadule.ReportsType.AppointmentPatnt
                 crpt = New crptAppointmentPatntl
                 myText = "Doctor & Stuff"
 
-            Case RMadule.ReportsType.AppAllpatnt
+            Case RMadule.ReportsType.AppointmentAllPatnt
                 crpt = New crptAppointmentAllPatnt
                 myText = "Doctor & Stuff"
 
-            Case RMadule.ReportsType.Doctorpatientmedrep
+            Case RMadule.ReportsType.DoctorPatientMedReportttt
                 crpt = New DoctorPatientMedReport
                 myText = "Patient Medical Report"
 
-            Case RMadule.ReportsType.presdiffpat
+            Case RMadule.ReportsType.DocPresDiffPatnt
                 crpt = New DocPresDiffPatnt
                 myText = "Prescriptions'"
 
-            Case RMadule.ReportsType.PatientList
+            Case RMadule.ReportsType.PatFileStateName
                 crpt = New crptPatFileStateName
                 myText = "Patients' List"
 
 
-            Case RMadule.ReportsType.patall
+            Case RMadule.ReportsType.PatMidAllNames
                 crpt = New crptPatMidAllNames
                 myText = "Patient Medical"
 
-            Case RMadule.ReportsType.docall
+            Case RMadule.ReportsType.DocMidAllNames
                 crpt = New crptDocMidAllNames
                 myText = "Doctor & Stuff"
 
@@ -186,10 +186,10 @@ Public Class frmReport
                 crpt = New crptexpenses
                 myText = "Expenses List"
 
-            Case RMadule.ReportsType.GrExpense
+            Case RMadule.ReportsType.GRExp
                 crpt = New crptGRExp
                 myText = "Expenses"
-            Case RMadule.ReportsType.GrExpensYear
+            Case RMadule.ReportsType.GRExpYear
                 crpt = New CrptGrExpYear
                 myText = "Expenses"
 
@@ -202,7 +202,7 @@ Public Class frmReport
             Case RMadule.ReportsType.INVOICE_BALANCES
                 crpt = New CRT_BALANCES
                 myText = "Invoices Balance"
-            Case RMadule.ReportsType.INVOICE_BALANCES_reminder
+            Case RMadule.ReportsType.BALANCES_reminder
                 crpt = New CRT_BALANCES_reminder
                 myText = "Invoices Balance"
             ' PROFIT_LOSS receives date range and doctor parameters below. PROFIT_LOSS_NEW is a
@@ -214,38 +214,38 @@ Public Class frmReport
                 crpt = New Crptgroup
                 myText = "Groups'  List"
 
-            Case RMadule.ReportsType.GrExpensMonth
+            Case RMadule.ReportsType.GRExpcateg_month
                 crpt = New crptGRExpcateg_month
                 myText = "Expenses"
 
-            Case RMadule.ReportsType.GrAppCalOneDoc
+            Case RMadule.ReportsType.GROneDocApp
                 crpt = New crptGROneDocApp
                 myText = "Appointments"
 
 
-            Case RMadule.ReportsType.GrAppCal
+            Case RMadule.ReportsType.GRDoctorApp
                 crpt = New crptGRDoctorApp
                 myText = "Appointments"
 
-            Case RMadule.ReportsType.GrpatSex
+            Case RMadule.ReportsType.GRSex
                 crpt = New crptGRSex
                 myText = "Patients/Sex"
 
-            Case RMadule.ReportsType.GrpatProvider
+            Case RMadule.ReportsType.GrProviderpat
                 crpt = New crptGRPatProvider
                 myText = "Patient/Provider"
 
-            Case RMadule.ReportsType.GrpatIncurance
+            Case RMadule.ReportsType.GRPatientGroups
                 crpt = New crptGRPatInsurance
                 myText = "Patient/Insurance"
 
-            Case RMadule.ReportsType.GrpatWeight
+            Case RMadule.ReportsType.GRWeight
                 crpt = New crptGRWeight
                 myText = "Biologic"
-            Case RMadule.ReportsType.GrpatTreatment
+            Case RMadule.ReportsType.GRTreatment
                 crpt = New crptGRTreatment
                 myText = "Doctor & Stuff"
-            Case RMadule.ReportsType.Grpat_Nationality
+            Case RMadule.ReportsType.GrNationality
                 crpt = New CrptGrNationality
                 myText = "Patients/Nationality"
 
@@ -258,27 +258,27 @@ Public Class frmReport
                 myText = "Patients/Disease"
 
                 '----------------------------Product-----------------------
-            Case RMadule.ReportsType.Products
+            Case RMadule.ReportsType.Product
                 crpt = New crptProduct
                 myText = "Products'List"
 
-            Case RMadule.ReportsType.Proudctcat
+            Case RMadule.ReportsType.ProdCat
                 crpt = New crptProdCat
                 myText = "Products'List By Category"
 
-            Case RMadule.ReportsType.ProudctForm
+            Case RMadule.ReportsType.ProdForm
                 crpt = New crptProdForm
                 myText = "Products'List By Form"
 
-            Case RMadule.ReportsType.ProudctSize
+            Case RMadule.ReportsType.ProdSize
                 crpt = New crptProdSize
                 myText = "Products'List By Size"
 
-            Case RMadule.ReportsType.ProudctStr
+            Case RMadule.ReportsType.ProdStrength
                 crpt = New crptProdStrength
                 myText = "Products'List By Strength"
 
-            Case RMadule.ReportsType.ProudctRetailPrice
+            Case RMadule.ReportsType.ProdPrice
                 crpt = New crptProdPrice
                 myText = "Products'List By Price"
 
@@ -287,97 +287,97 @@ Public Class frmReport
             Case RMadule.ReportsType.Dispense
                 crpt = New crptDespense
                 myText = "Dispense"
-            Case RMadule.ReportsType.DispenseInfo
+            Case RMadule.ReportsType.Dispense_Info
                 crpt = New crptDespence_info
                 myText = "Dispense'Order"
 
 
-            Case RMadule.ReportsType.Balances
+            Case RMadule.ReportsType.Dispense_Balance
                 crpt = New crptdisp_balance
                 myText = "Dispense'Balance"
 
-            Case RMadule.ReportsType.purch
+            Case RMadule.ReportsType.Purchase
                 crpt = New CrptPurchase
                 myText = "Purchase"
 
-            Case RMadule.ReportsType.PurchaseInfo
+            Case RMadule.ReportsType.Purchase_Info
                 crpt = New crptPurchase_info
                 myText = "Purchase'Order"
 
-            Case RMadule.ReportsType.PurchaseInfo_product
+            Case RMadule.ReportsType.Purchase_Product
                 crpt = New CrptPurchaseProduct
                 myText = "Purchase'Order"
 
 
 
             '------------- Patient MID
-            Case RMadule.ReportsType.rptPatPrisDoc
+            Case RMadule.ReportsType.Patient_Doctor
                 crpt = New CRT_PATIENTS_DOCTOR
                 myText = "Patients'List By Doctors"
 
-            Case RMadule.ReportsType.rptPatIncur
+            Case RMadule.ReportsType.Patient_Insurance
                 crpt = New CRT_PATIENTS_INSURANCE
                 myText = "Patients'  List By Insurances"
 
-            Case RMadule.ReportsType.rptPatNationalite
+            Case RMadule.ReportsType.Patient_Nationality
                 crpt = New CRT_PATIENTS_NATIONALITY
                 myText = "Patients'List By Nationalities"
 
-            Case RMadule.ReportsType.rptPatCity
+            Case RMadule.ReportsType.Patient_City
                 crpt = New CRT_PATIENTS_City
                 myText = "Patients'List By City"
 
-            Case RMadule.ReportsType.rptPatDisease
+            Case RMadule.ReportsType.Patient_Disease
                 crpt = New CRT_PATIENTS_DISEASE
                 myText = "Patients'List By Diseases"
 
-            Case RMadule.ReportsType.rptPatCountry
+            Case RMadule.ReportsType.Country
                 crpt = New Crt_Patient_Country
                 myText = "Patients'List By Countries"
 
-            Case RMadule.ReportsType.rptPatGenetic
+            Case RMadule.ReportsType.Genitic
                 crpt = New Crt_Patient_Genitic
                 myText = "Patients'List By Genitics"
 
                 'view
-            Case RMadule.ReportsType.rptPatCountry_view
+            Case RMadule.ReportsType.Country_view
                 crpt = New CRT_Patient_Country_view
                 myText = "Patients'List By Countries"
 
-            Case RMadule.ReportsType.rptPatGenetic_view
+            Case RMadule.ReportsType.Genitic_view
                 crpt = New CRT_Patient_Genitic_view
                 myText = "Patients'List By Genitics"
 
-            Case RMadule.ReportsType.rptPatDisease_view
+            Case RMadule.ReportsType.Patient_DiseaseView
                 crpt = New CRT_PATIENTS_DISEASE_View
                 myText = "Patients'List By Diseases"
 
-            Case RMadule.ReportsType.rptPatIncur_view
+            Case RMadule.ReportsType.Patient_InsuranceView
                 crpt = New CRT_PATIENTS_INSURANCE_View
                 myText = "Patients'List By Insurances"
 
-            Case RMadule.ReportsType.rptPatNationalite_view
+            Case RMadule.ReportsType.Patient_NationalityView
                 crpt = New CRT_PATIENTS_NATIONALITY_View
                 myText = "Patients'List By Nationalities"
 
-            Case RMadule.ReportsType.rptPatPrisDoc_view
+            Case RMadule.ReportsType.Patient_DoctorView
                 crpt = New CRT_PATIENTS_DOCTOR_View
                 myText = "Patients'List By Doctor"
 
 
-            Case RMadule.ReportsType.rptPatRef_view
+            Case RMadule.ReportsType.Patient_Referral_view
                 crpt = New CRT_Patient_Referral_view
                 myText = "Patients'List By Referral"
 
-            Case RMadule.ReportsType.rptPatRef
+            Case RMadule.ReportsType.Patients_Referral
                 crpt = New Crt_Patients_Referral
                 myText = "Patients'List By Referral"
 
-            Case RMadule.ReportsType.rptPatProvider
+            Case RMadule.ReportsType.Patient_Group
                 crpt = New Crt_Patient_Group
                 myText = "Patients'List By Provider"
 
-            Case RMadule.ReportsType.rptPatProvider_view
+            Case RMadule.ReportsType.Patient_Group_view
                 crpt = New CRT_Patient_Group_view
                 myText = "Patients'List By Provider"
                 ' END Patient MID
@@ -385,27 +385,27 @@ Public Class frmReport
                 crpt = New CrptProfit_Loss
                 myText = "Profit & Loss"
 
-            Case RMadule.ReportsType.invDoc
+            Case RMadule.ReportsType.invoice_doctor
                 crpt = New crptinvoice_doctor
                 myText = "Invoices By Doctor"
 
-            Case RMadule.ReportsType.invTreat
+            Case RMadule.ReportsType.invoice_dtreatment
                 crpt = New crptinvoice_dtreatment
                 myText = "Invoices By Treatment"
 
-            Case RMadule.ReportsType.invInsur
+            Case RMadule.ReportsType.invoice_insurance
                 crpt = New crptinvoice_insurance
                 myText = "Invoices By Insurance"
 
-            Case RMadule.ReportsType.InvProv
+            Case RMadule.ReportsType.invoice_provider
                 crpt = New crptinvoice_provider
                 myText = "Invoices By Provider"
 
 
-            Case RMadule.ReportsType.ProudctRetailPrice_NEW
+            Case RMadule.ReportsType.ProdRetailPrice
                 crpt = New CrptProdRetailPrice
                 myText = "Products By Retail Price"
-            Case RMadule.ReportsType.ProudctSupp
+            Case RMadule.ReportsType.Prodsupp
                 crpt = New CrptProdsupp
                 myText = "Products By Supplier"
 
@@ -415,19 +415,19 @@ Public Class frmReport
             'REPORT FOR PRINT ******
             '
             '-------------------------------------
-            Case RMadule.ReportsType.Prescriptions_logo
+            Case RMadule.ReportsType.pres_logo
                 crpt = New crptPres_logo
                 myText = "Prescription"
 
-            Case RMadule.ReportsType.presdiffpat_logo
+            Case RMadule.ReportsType.DocPresDiffPatnt_logo
                 crpt = New DocPresDiffPatnt_logo
                 myText = "Prescription"
 
-            Case RMadule.ReportsType.PurchaseInfo_logo
+            Case RMadule.ReportsType.Purchase_Info_logo
                 crpt = New crptPurchase_info_logo
                 myText = "Purchase"
 
-            Case RMadule.ReportsType.DispenseInfo_logo
+            Case RMadule.ReportsType.Dispense_Info_logo
                 crpt = New crptDespence_info_logo
                 myText = "Dispense"
 
@@ -441,58 +441,58 @@ Public Class frmReport
                 crpt = New CRT_Qoutation_BRITISH_logo
                 myText = "Qoutation"
 
-            Case RMadule.ReportsType.GrInvDoc
+            Case RMadule.ReportsType.Inv_Doc_Graph
                 crpt = New Crpt_Inv_Doc_Graph
                 myText = "Invoices/Doctor"
-            Case RMadule.ReportsType.GrInvspec
+            Case RMadule.ReportsType.Inv_spec_Graph
                 crpt = New Crpt_Inv_spec_Graph
                 myText = "Invoices/Specialty"
-            Case RMadule.ReportsType.GrInvinsu
+            Case RMadule.ReportsType.Inv_Insu_Graph
                 crpt = New Crpt_Inv_Insu_Graph
                 myText = "Invoices/Insurance"
-            Case RMadule.ReportsType.GrInvprov
+            Case RMadule.ReportsType.Inv_Prov_Graph
                 crpt = New Crpt_Inv_Prov_Graph
                 myText = "Invoices/Provider"
-            Case RMadule.ReportsType.GrInvpay
+            Case RMadule.ReportsType.Inv_pay_Graph
                 crpt = New Crpt_Inv_Pay_Graph
                 myText = "Invoices/Payment Mode"
-            Case RMadule.ReportsType.GrInvtreat
+            Case RMadule.ReportsType.Inv_treat_Graph
                 crpt = New Crpt_Inv_treat_Graph
                 myText = "Invoices/Treatment"
-            Case RMadule.ReportsType.GrPresprod
+            Case RMadule.ReportsType.graph_pres_prod
                 crpt = New Crpt_graph_pres_prod
                 myText = "Product/Prescription"
-            Case RMadule.ReportsType.invVet
+            Case RMadule.ReportsType.invoices_patient
                 crpt = New Crptinvoices_patient
                 myText = "Invoices By Patient"
-            Case RMadule.ReportsType.invreg
+            Case RMadule.ReportsType.invoices_type
                 crpt = New Crptinvoices_type
                 myText = "Invoices By Type"
-            Case RMadule.ReportsType.invpay
+            Case RMadule.ReportsType.invoices_pay
                 crpt = New Crptinvoices_pay
                 myText = "Invoices By Payment Mode"
-            Case RMadule.ReportsType.invstat
+            Case RMadule.ReportsType.invoices_status
                 crpt = New Crptinvoices_status
                 myText = "Invoices By Status"
 
-            Case RMadule.ReportsType.Purchases_supplier
+            Case RMadule.ReportsType.Purchase_supplier
                 crpt = New CrptPurchase_supplier
                 myText = "Purchases By Supplier"
 
-            Case RMadule.ReportsType.Purchases_doctor
+            Case RMadule.ReportsType.Purchase_doctor
                 crpt = New CrptPurchase_doctor
                 myText = "Purchases By Doctor"
 
 
-            Case RMadule.ReportsType.Despenses_doctor
+            Case RMadule.ReportsType.Despense_doctor
                 crpt = New crptDespense_doctor
                 myText = "Dispense By Doctor"
 
-            Case RMadule.ReportsType.Despenses_patient
+            Case RMadule.ReportsType.Despense_patient
                 crpt = New crptDespense_patient
                 myText = "Dispense By Patient"
 
-            Case RMadule.ReportsType.Despenses_product
+            Case RMadule.ReportsType.Dis_product
                 crpt = New crptDis_product
                 myText = "Dispense By Product"
 
@@ -516,19 +516,19 @@ Public Class frmReport
             Case RMadule.ReportsType.remind_reorder
                 crpt = New crpt_remind_reorder
                 myText = "Reminder Reorders"
-            Case RMadule.ReportsType.VacList
+            Case RMadule.ReportsType.Vaccination
                 crpt = New Crpt_Vaccination
                 myText = "Vaccination List"
-            Case RMadule.ReportsType.VacOwner
+            Case RMadule.ReportsType.Vaccination_Owner
                 crpt = New Crpt_Vaccination_Owner
                 myText = "Vaccination List By Patient"
-            Case RMadule.ReportsType.VacDoctor
+            Case RMadule.ReportsType.Vaccination_Doctor
                 crpt = New Crpt_Vaccination_Doctor
                 myText = "Vaccination List By Doctor"
-            Case RMadule.ReportsType.VacVaccination
+            Case RMadule.ReportsType.Vaccination_Vaccination
                 crpt = New Crpt_Vaccination_Vaccination
                 myText = "Vaccination List By Vaccination"
-            Case RMadule.ReportsType.AnimalLab
+            Case RMadule.ReportsType.LabTest
                 crpt = New Crpt_Animal_LabTest
                 myText = "Patient Lab Test"
             Case RMadule.ReportsType.GrLabTest
@@ -536,7 +536,7 @@ Public Class frmReport
                 myText = "Patient Lab Test Trend Graph "
 
             ' The last case. Values not listed above leave crpt unassigned.
-            Case RMadule.ReportsType.HealthInsuranceClaim
+            Case RMadule.ReportsType.Claim
                 crpt = New CrptClaim
                 myText = "Health Insurance Claim Form"
         End Select
