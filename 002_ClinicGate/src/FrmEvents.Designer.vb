@@ -51,6 +51,7 @@ Partial Class FrmEvents
         '
         'gridevent
         '
+        Me.gridevent.AllowUserToAddRows = False
         Me.gridevent.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.gridevent.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.gridevent.Location = New System.Drawing.Point(12, 244)

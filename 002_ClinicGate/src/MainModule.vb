@@ -5,7 +5,7 @@ Imports System.Text.RegularExpressions
 ''' The shared connection and command every form uses, and the helpers the forms call.
 ''' </summary>
 Module MainModule
-    Public cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & appPath & "Database\HOSPITAL08.mdb")
+    Public cn As New OleDbConnection
     Public cmd As New OleDb.OleDbCommand
     Public Dr As DbDataReader = New DataTable().CreateDataReader()
     Public ad As New OleDb.OleDbDataAdapter
@@ -32,7 +32,10 @@ Module MainModule
 
     ''' <summary>Opens the shared connection if it is closed and binds cmd to it.</summary>
     Public Sub State()
-        If cn.State <> ConnectionState.Open Then cn.Open()
+        If cn.State <> ConnectionState.Open Then
+            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & appPath & "Database\HOSPITAL08.mdb"
+            cn.Open()
+        End If
         cmd.Connection = cn
     End Sub
 

@@ -1072,6 +1072,7 @@ Partial Class frmDoctorStuff
         '
         'gridse_Doc
         '
+        Me.gridse_Doc.AllowUserToAddRows = False
         Me.gridse_Doc.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.gridse_Doc.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.gridse_Doc.Location = New System.Drawing.Point(3, 3)
@@ -1175,6 +1176,7 @@ Partial Class frmDoctorStuff
         '
         'gridDoctorStuff
         '
+        Me.gridDoctorStuff.AllowUserToAddRows = False
         Me.gridDoctorStuff.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.gridDoctorStuff.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.gridDoctorStuff.Location = New System.Drawing.Point(7, 424)
@@ -1286,6 +1288,7 @@ Partial Class frmDoctorStuff
         '
         'GrdHolidays
         '
+        Me.GrdHolidays.AllowUserToAddRows = False
         Me.GrdHolidays.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.GrdHolidays.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GrdHolidays.Location = New System.Drawing.Point(-1, 2)

@@ -978,6 +978,7 @@ Partial Class frmInsuraceClaim
         '
         'Gridsepat
         '
+        Me.Gridsepat.AllowUserToAddRows = False
         Me.Gridsepat.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.Gridsepat.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Gridsepat.Location = New System.Drawing.Point(3, 3)

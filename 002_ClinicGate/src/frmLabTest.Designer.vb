@@ -298,6 +298,7 @@ Partial Class frmLabTest
         '
         'grdDisease
         '
+        Me.grdDisease.AllowUserToAddRows = False
         Me.grdDisease.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.grdDisease.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grdDisease.Location = New System.Drawing.Point(3, 4)

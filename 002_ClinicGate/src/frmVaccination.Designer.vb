@@ -144,6 +144,7 @@ Partial Class frmVaccination
         '
         'grdDisease
         '
+        Me.grdDisease.AllowUserToAddRows = False
         Me.grdDisease.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.grdDisease.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.grdDisease.Location = New System.Drawing.Point(3, 4)

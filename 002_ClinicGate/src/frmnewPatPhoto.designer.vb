@@ -623,6 +623,7 @@ Partial Class frmnewPatPhoto
         '
         'gridsepat
         '
+        Me.gridsepat.AllowUserToAddRows = False
         Me.gridsepat.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.gridsepat.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.gridsepat.Location = New System.Drawing.Point(1, 2)

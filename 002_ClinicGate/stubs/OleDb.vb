@@ -48,7 +48,8 @@ Public Class OleDbConnection
     End Sub
 
     Public Sub Close()
-        If Sqlite IsNot Nothing Then Sqlite.Close()
+        If Sqlite IsNot Nothing Then Sqlite.Dispose()
+        Sqlite = Nothing
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
