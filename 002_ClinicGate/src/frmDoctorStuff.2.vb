@@ -51,8 +51,8 @@ Partial Public Class frmDoctorStuff
         txtDegree.Text = ""
         txtNameSearch.Text = ""
 
-        dtpStartTime.Text = "# 08:00:00 AM #"
-        dtpClosingTime.Text = "# 06:00:00 PM #"
+        dtpStartTime.Value = Today.AddHours(8)
+        dtpClosingTime.Value = Today.AddHours(18)
         cmbAppontment.SelectedIndex = 1
         clbWeekdayOff.SelectedIndex = 0
         cmbDesignation.SelectedIndex = 0

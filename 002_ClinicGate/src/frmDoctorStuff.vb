@@ -69,8 +69,8 @@ Partial Public Class frmDoctorStuff
             ' means reordering the tabs in the designer changes which page disappears.
             TabControl1.Controls.Remove(TabControl1.TabPages(2))
         End If
-        dtpStartTime.Text = "# 08:00:00 AM #"
-        dtpClosingTime.Text = "# 06:00:00 PM #"
+        dtpStartTime.Value = Today.AddHours(8)
+        dtpClosingTime.Value = Today.AddHours(18)
 
         cmdClear.BackColor = colors.cmd_clear
         cmdSave.BackColor = colors.cmd_save

@@ -105,7 +105,11 @@ Public Class OleDbCommand
 
     Public Function ExecuteNonQuery() As Integer
         Using c As SqliteCommand = ToSqlite()
-            Return c.ExecuteNonQuery()
+            Try
+                Return c.ExecuteNonQuery()
+            Catch ex As SqliteException
+                Throw New InvalidOperationException(ex.Message & ": " & c.CommandText, ex)
+            End Try
         End Using
     End Function
 

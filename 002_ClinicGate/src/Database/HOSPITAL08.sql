@@ -50,6 +50,10 @@ CREATE TABLE Treate_Spec (Id INTEGER PRIMARY KEY AUTOINCREMENT, Treate_Id INTEGE
 CREATE TABLE Treate_Dept (Id INTEGER PRIMARY KEY AUTOINCREMENT, Tredept_Id INTEGER, Depe_Id INTEGER);
 CREATE TABLE Treate_Insurance (Id INTEGER PRIMARY KEY AUTOINCREMENT, Treate_Id INTEGER, Ins_Id INTEGER);
 CREATE TABLE Treate_Company (Id INTEGER PRIMARY KEY AUTOINCREMENT, Treate_Id INTEGER, Company_Id INTEGER);
+-- The screens drop these views and make them again with their current filter.
+CREATE VIEW Doctor_Stuff AS SELECT * FROM EMPLOYEES;
+CREATE VIEW Pet_LabTest_File_View AS SELECT * FROM Pet_LabTest_File;
+CREATE VIEW Pet_Vaccination_File_View AS SELECT * FROM Pet_Vaccination_File;
 INSERT INTO setup (setup_patient_file_no, setup_patient_file_prefix, setup_menu_file_no, setup_menu_file_prefix) VALUES (2, 'P', 2, 'C');
 INSERT INTO TITLES (TitleId, Title) VALUES (1, 'Mr'), (2, 'Mrs'), (3, 'Ms'), (4, 'Dr');
 INSERT INTO sex (sexid, sex) VALUES (1, 'Male'), (2, 'Female');
