@@ -75,4 +75,9 @@ Public Class frmphotoreport
         Controls.Add(CrystalReportViewer1)
         Size = New Size(850, 500)
     End Sub
+
+    ''' <summary>The report comes without its filter, so the patient's selection formula is applied here.</summary>
+    Private Sub frmphotoreport_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        CrystalReportViewer1.SelectionFormula = Gs_SelectionFormula
+    End Sub
 End Class
