@@ -48,12 +48,27 @@ Module Program
 
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Assembly Is GetType(Form).Assembly AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.Modal Then
+                For Each button In Descendants(f).OfType(Of Button)().Where(Function(b) b.Text.Replace("&", "") = "Open")
+                    button.PerformClick()
+                Next
+            End If
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(CStr(If(text Is Nothing, f.Text, text.GetValue(f))))
                 f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
             End If
         Next
+    End Sub
+
+    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a picture or a label.</summary>
+    Sub ClickOn(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Clicks a cell of a grid, as the mouse does.</summary>
