@@ -217,7 +217,8 @@ Public Module JetSql
         Dim top As String = Nothing
         For Each m As Match In Pieces.Matches(sql)
             If m.Groups(1).Success Then
-                out.Append(m.Value)
+                Dim literal As Object = ToValue(m.Value.Substring(1, m.Value.Length - 2))
+                out.Append(If(TypeOf literal Is String AndAlso CStr(literal).Length = 19 AndAlso CStr(literal) <> m.Value.Substring(1, m.Value.Length - 2), "'" & CStr(literal) & "'", m.Value))
                 Continue For
             End If
             Dim s As String = m.Value

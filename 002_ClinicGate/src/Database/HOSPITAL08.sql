@@ -60,7 +60,7 @@ INSERT INTO sex (sexid, sex) VALUES (1, 'Male'), (2, 'Female');
 INSERT INTO DESIGNATIONS (desigId, desig_name, desig_status) VALUES (1, 'Doctor', 1), (2, 'Admin', 1), (3, 'Nurse', 1);
 INSERT INTO DoctorDepartments (ID, Department, SType) VALUES (52, 'General', 1);
 INSERT INTO DEPARTMENTS (deptId, dept_name, SType, DocDept_ID) VALUES (1, 'General Practice', 1, 52);
-INSERT INTO EMPLOYEES (empId, emp_title, emp_firstname, emp_lastname, emp_designation, emp_dept, emp_docdept, emp_degree, emp_starttime, emp_closetime, emp_appointment, emp_dayoff, emp_Break_from, emp_Break_to, Emp_StartDay, emp_email) VALUES (1, 4, 'JOHN', 'DOE', 1, 1, 52, 'MD', '08:00:00', '18:00:00', '0', '', '13:00', '14:00', 0, 'doctor@clinic.example');
+INSERT INTO EMPLOYEES (empId, emp_title, emp_firstname, emp_lastname, emp_designation, emp_dept, emp_docdept, emp_degree, emp_starttime, emp_closetime, emp_appointment, emp_dayoff, emp_Break_from, emp_Break_to, Emp_StartDay, emp_email) VALUES (1, 4, 'JOHN', 'DOE', 1, 1, 52, 'MD', '2026-01-01 08:00:00', '2026-01-01 18:00:00', '0', '', '13:00', '14:00', 0, 'doctor@clinic.example');
 INSERT INTO Rights (rightsId, All_Doctors) VALUES (47, '1');
 INSERT INTO DISEASES (diseaseId, disease_name) VALUES (1, 'DIABETES'), (2, 'HYPERTENSION'), (3, 'ASTHMA'), (28, 'NONE');
 INSERT INTO Country (locationId, location) VALUES (1, 'UNITED STATES'), (2, 'CANADA');
