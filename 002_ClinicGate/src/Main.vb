@@ -9,6 +9,8 @@ Public Class Main
         cmd.CommandText = "select All_Doctors from Rights where rightsId = 47"
         All_Doctors = cmd.ExecuteScalar().ToString()
         Doctors_Ava.AvailableDoc()
+        ' With no login screen, the user is the first doctor on duty.
+        EmpId = Val(Doctors_Ava.allEmp.Split(","c)(0))
         Me.Text = msgTitle
     End Sub
 
