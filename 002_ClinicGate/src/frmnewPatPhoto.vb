@@ -403,8 +403,8 @@ Public Class frmnewPatPhoto
             Try
                 ' File.Copy without overwrite throws when the file already exists in the target
                 ' folder, and the catch skips that file with no message.
-                File.Copy(photoFile, PICPath & doctorid & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf("\")))
-                photoFile = PICPath & doctorid & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf("\"))
+                File.Copy(photoFile, PICPath & doctorid & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+                photoFile = PICPath & doctorid & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 If op = "" Then
                     op = photoFile
                 Else
@@ -478,8 +478,8 @@ Public Class frmnewPatPhoto
         For Each photoFile As String In fileEntries
             Dim EntryName() As String = Split(photoFile, "\")
             Try
-                File.Copy(photoFile, PICPath & GetItemData(cmbdoctor, -1) & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf("\")))
-                photoFile = PICPath & GetItemData(cmbdoctor, -1) & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf("\"))
+                File.Copy(photoFile, PICPath & GetItemData(cmbdoctor, -1) & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf(IO.Path.DirectorySeparatorChar)))
+                photoFile = PICPath & GetItemData(cmbdoctor, -1) & "'\" & cmbPatient.Text & photoFile.Substring(photoFile.LastIndexOf(IO.Path.DirectorySeparatorChar))
                 If op = "" Then
                     op = photoFile
                 Else
@@ -739,7 +739,7 @@ Public Class frmnewPatPhoto
         If lfdlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             For Each pathi As String In lfdlg.FileNames
                 Dim imgName As String = ""
-                imgName = pathi.Substring(pathi.LastIndexOf("\"))
+                imgName = pathi.Substring(pathi.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
                 If allPathPhot = "" Then
                     allPathPhot = pathi
@@ -751,7 +751,7 @@ Public Class frmnewPatPhoto
                 If tmpArrPhoto <> "" Then
                     allPathPhot = tmpArrPhoto & "," & allPathPhot
                 End If
-                Dim tmparr() As String = Split(pathi, "\")
+                Dim tmparr() As String = Split(pathi, IO.Path.DirectorySeparatorChar)
                 Array.Reverse(tmparr)
                 Try
                     ' Keyed by file name for RefreshImage. Collection.Add throws on a key already

@@ -65,6 +65,25 @@ Public Class PatientLookupTests
     End Sub
 
     <Fact>
+    Sub A_photo_is_uploaded_and_saved_with_the_patient()
+        Dim screen = OpenPatients()
+        screen.ofdPatientPhoto.FileName = IO.Path.Combine(appPath, "Images", "null.jpg")
+        screen.cmdUpload.PerformClick()
+        Assert.Equal(screen.ofdPatientPhoto.FileName, screen.pbPatient.ImageLocation)
+        screen.cmbTitle.SelectedIndex = 1
+        screen.txtFirstname.Text = "ANNA"
+        screen.txtLastName.Text = "SMITH"
+        screen.cmbSex.SelectedIndex = 1
+        screen.cmbDoctor.SelectedIndex = 2
+        screen.txtMobile.Text = "0501"
+        screen.clbDisease.SetItemChecked(1, True)
+        screen.cmdSave.PerformClick()
+        Dim stored = CStr(Query("select patient_image from PATIENT_DETAILS").Single())
+        Assert.EndsWith("P1.jpg", stored)
+        Assert.True(IO.File.Exists(stored.Replace("\", "/")))
+    End Sub
+
+    <Fact>
     Sub A_cleared_photo_is_dropped_from_the_patient()
         Dim screen = OpenPatients()
         State()

@@ -8,6 +8,9 @@ Module Program
     ''' <summary>The texts of the message boxes answered since the last Start.</summary>
     Public Messages As New List(Of String)
     Private answers As New Queue(Of DialogResult)
+    Private answered As New HashSet(Of Form)
+    ''' <summary>The file the next file dialog is given.</summary>
+    Public FileToPick As String = ""
     Private WithEvents answerer As New Timer With {.Interval = 30}
 
     ''' <summary>Closes what is open, deletes the database and starts Main as the program does.</summary>
@@ -48,10 +51,11 @@ Module Program
 
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.GetType().Assembly Is GetType(Form).Assembly AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.Modal Then
-                For Each button In Descendants(f).OfType(Of Button)().Where(Function(b) b.Text.Replace("&", "") = "Open")
-                    button.PerformClick()
-                Next
+            If f.GetType().Assembly Is GetType(Form).Assembly AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.Visible AndAlso Not answered.Contains(f) Then
+                ' A file dialog takes the file name typed into it, or the one the test set, on a real Enter key.
+                answered.Add(f)
+                Process.Start("sh", "-c ""sleep 0.5; " & If(FileToPick = "", "", "xdotool type --delay 1 '" & FileToPick & "'; ") & "xdotool key Return""")
+                FileToPick = ""
             End If
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
