@@ -65,7 +65,7 @@ Module Program
         Next
     End Sub
 
-    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+    Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
