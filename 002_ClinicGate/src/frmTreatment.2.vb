@@ -1,7 +1,7 @@
 Partial Public Class frmTreatment
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim j As Object
         Dim Validator As Boolean = True
 

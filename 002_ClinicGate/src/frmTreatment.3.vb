@@ -4,18 +4,18 @@ Imports CrystalDecisions.Shared
 Partial Public Class frmTreatment
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrice.TextChanged
         ' Each edit is passed through checkDouble and written back, so the box only ever holds
         ' what checkDouble returns. The other four amount boxes follow the same rule.
         txtPrice.Text = checkDouble(txtPrice.Text)
     End Sub
-    Private Sub cbInsPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbInsPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbInsPrice.CheckedChanged
         cbInsPriceSub()
     End Sub
-    Private Sub cbGroups_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbGroups_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGroups.CheckedChanged
         cbGroupsSub()
     End Sub
-    Private Sub rbInsPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbInsPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbInsPrice.CheckedChanged
         ' Fixed-price mode resets the percentage to "0" and unchecks and locks cbInsAll. cbInsAll
         ' can be used only while percentage mode is chosen.
         If rbInsPrice.Checked Then
@@ -31,7 +31,7 @@ Partial Public Class frmTreatment
 
     End Sub
 
-    Private Sub rbInsPercent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbInsPercent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbInsPercent.CheckedChanged
         ' Percentage mode empties the price box (to "", not "0") and unlocks cbInsAll again.
         If rbInsPercent.Checked Then
             txtInsPercent.Visible = True
@@ -43,7 +43,7 @@ Partial Public Class frmTreatment
             txtInsPercent.Enabled = False
         End If
     End Sub
-    Private Sub rbGroPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbGroPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbGroPrice.CheckedChanged
         ' Same rule as the insurance pair: cbGroupsAll is usable only in percentage mode.
         If rbGroPrice.Checked Then
             txtGroPrice.Visible = True
@@ -56,7 +56,7 @@ Partial Public Class frmTreatment
             txtGroPrice.Enabled = False
         End If
     End Sub
-    Private Sub rbGroPercent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbGroPercent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbGroPercent.CheckedChanged
         If rbGroPercent.Checked Then
             txtGroPercent.Visible = True
             txtGroPercent.Enabled = True
@@ -71,7 +71,7 @@ Partial Public Class frmTreatment
 
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         ReportState()
         ' Cleared on every print, so nothing set by an earlier print stays in it.
         Gs_SelectionFormula = ""
@@ -98,7 +98,7 @@ Partial Public Class frmTreatment
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub clbSpiciality_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub clbSpiciality_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clbSpiciality.SelectedIndexChanged
         Try
 
             Dim i, c As Object
@@ -120,7 +120,7 @@ Partial Public Class frmTreatment
     ''' Label8 and Label7 form a toggle pair, and only one of them is shown at a time. The same
     ''' pattern holds for Label10/Label11, Label16/Label20 and Label22/Label23.
     ''' </summary>
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         Dim j, i As Object
         If Label8.Text <> "Check All" Then
             For j = 0 To clbSpiciality.Items.Count - 1
@@ -141,22 +141,22 @@ Partial Public Class frmTreatment
     ''' <summary>
     ''' Any change to a search filter rebuilds the grid.
     ''' </summary>
-    Private Sub cmbSeGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSeGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeGroups.SelectedIndexChanged
         subGridView()
     End Sub
-    Private Sub cmbSeIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSeIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeIns.SelectedIndexChanged
         subGridView()
     End Sub
-    Private Sub txtInsPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtInsPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInsPrice.TextChanged
         txtInsPrice.Text = checkDouble(txtInsPrice.Text)
     End Sub
-    Private Sub txtInsPercent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtInsPercent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInsPercent.TextChanged
         txtInsPercent.Text = checkDouble(txtInsPercent.Text)
     End Sub
-    Private Sub txtGroPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtGroPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGroPrice.TextChanged
         txtGroPrice.Text = checkDouble(txtGroPrice.Text)
     End Sub
-    Private Sub txtGroPercent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtGroPercent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGroPercent.TextChanged
         txtGroPercent.Text = checkDouble(txtGroPercent.Text)
     End Sub
     Private Sub Alias1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -168,17 +168,17 @@ Partial Public Class frmTreatment
         checkChars(sender, 0, 4)
         sender.Text = UCase(sender.Text)
     End Sub
-    Private Sub txtTreatment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTreatment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTreatment.TextChanged
         ' While iPut is True, checkChars is skipped for this box.
         If iPut Then Return
         checkChars(txtTreatment, 1, txtTreatment.Text.Length)
     End Sub
-    Private Sub txtTreatment_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTreatment_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTreatment.Leave
         ' Case is changed only when focus leaves, not on every keystroke as with Alias1 and
         ' Alias2.
         txtTreatment.Text = upper(txtTreatment.Text)
     End Sub
-    Private Sub cmbIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIns.SelectedIndexChanged
         State()
         Dim Ins, per As Integer
         Dim prI As Double
@@ -212,7 +212,7 @@ Partial Public Class frmTreatment
             cbInsAll.Checked = False
         End If
     End Sub
-    Private Sub cmbGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbGroups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGroups.SelectedIndexChanged
         State()
         Dim Ins, per As Integer
         Dim prI As Double
@@ -245,7 +245,7 @@ Partial Public Class frmTreatment
             cbGroupsAll.Checked = False
         End If
     End Sub
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
         Dim j, i As Object
         If Label7.Text <> "UnCheck All" Then
             For j = 0 To clbSpiciality.Items.Count - 1
@@ -265,7 +265,7 @@ Partial Public Class frmTreatment
     ''' <summary>
     ''' The checked departments decide which specialties clbSpiciality lists.
     ''' </summary>
-    Private Sub ClbDepartment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClbDepartment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClbDepartment.SelectedIndexChanged
         Dim i, c As Object
         Try
             c = 0
@@ -308,7 +308,7 @@ Partial Public Class frmTreatment
     ''' used in the search query. The price box is cleared and unlocked because choosing a product
     ''' locks it.
     ''' </summary>
-    Private Sub cmbCharge_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbCharge_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCharge.SelectedIndexChanged
         txtPrice.Enabled = True
         txtPrice.Text = ""
         Select Case cmbCharge.SelectedIndex
@@ -334,10 +334,10 @@ Partial Public Class frmTreatment
                 CmbProduct.Visible = True
         End Select
     End Sub
-    Private Sub cmbseTreatment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbseTreatment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbseTreatment.SelectedIndexChanged
         subGridView()
     End Sub
-    Private Sub cmbSeCharge_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSeCharge_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeCharge.SelectedIndexChanged
         ' The nested IIf takes the display name from the table for the charge kind: Charge_Id 0
         ' uses treat_name, 1 uses LabTest, 2 uses Vaccination, and any other value uses Products.
         Sql = "SELECT Treatments.treatId as Code, IIf(Treatments.Charge_Id=0,Treatments.treat_name,IIf(Treatments.Charge_Id=1,LabTest.LabTest,IIf(Treatments.Charge_Id=2,Vaccination.Vaccination_name,Products.Item_name))) AS name " & _
@@ -354,16 +354,16 @@ Partial Public Class frmTreatment
         End Select
         subGridView()
     End Sub
-    Private Sub cmbSeVaccination_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSeVaccination_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeVaccination.SelectedIndexChanged
         subGridView()
     End Sub
-    Private Sub cmbSeLab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSeLab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeLab.SelectedIndexChanged
         subGridView()
     End Sub
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub CmbProduct_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbProduct_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbProduct.SelectedIndexChanged
         Dim i As Integer
         ' Id 0 means no product is chosen, so the price is typed by hand.
         i = GetItemData(CmbProduct)
@@ -381,7 +381,7 @@ Partial Public Class frmTreatment
             txtPrice.Enabled = False
         End If
     End Sub
-    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         Dim j, i As Object
         If Label10.Text <> "Check All" Then
             For j = 0 To ClbDepartment.Items.Count - 1
@@ -397,7 +397,7 @@ Partial Public Class frmTreatment
             Next
         End If
     End Sub
-    Private Sub Label11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         Dim j, i As Object
         If Label11.Text <> "UnCheck All" Then
             For j = 0 To ClbDepartment.Items.Count - 1
@@ -456,10 +456,10 @@ Partial Public Class frmTreatment
             ClbCompany.Enabled = False
         End If
     End Sub
-    Private Sub ClbIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClbIns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClbIns.SelectedIndexChanged
 
     End Sub
-    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
         Dim j, i As Object
         If Label16.Text <> "Check All" Then
             For j = 0 To ClbIns.Items.Count - 1
@@ -475,7 +475,7 @@ Partial Public Class frmTreatment
             Next
         End If
     End Sub
-    Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label22.Click
         Dim j, i As Object
         If Label22.Text <> "Check All" Then
             For j = 0 To ClbCompany.Items.Count - 1
@@ -491,7 +491,7 @@ Partial Public Class frmTreatment
             Next
         End If
     End Sub
-    Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click
         Dim j, i As Object
         If Label23.Text <> "UnCheck All" Then
             For j = 0 To ClbCompany.Items.Count - 1

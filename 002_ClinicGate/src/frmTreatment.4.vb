@@ -19,7 +19,7 @@ Partial Public Class frmTreatment
 
     'Labels
     'Insurance Companies
-    Private Sub Label20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label20.Click
         Dim Y As Object
         ' Any label text other than "UnCheck All" makes this click check every company, so the
         ' label's text decides which way the click goes.

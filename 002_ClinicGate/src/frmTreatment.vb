@@ -10,7 +10,7 @@ Partial Public Class frmTreatment
     ''' Saves edits to the selected treatment. Every check runs before the first database write, so
     ''' a failed check only marks the control through Err and leaves the data untouched.
     ''' </summary>
-    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
 
         '   **********************************
         '   Prohibit Using Module in Old Versions
