@@ -27,6 +27,22 @@ Public Class PatientLookupTests
     End Sub
 
     <Fact>
+    Sub The_ethnic_screen_it_opens_refreshes_the_ethnic_list_on_closing()
+        Dim main = Start()
+        State()
+        cmd.CommandText = "insert into Genitic(Genitic) values('NORDIC')"
+        cmd.ExecuteNonQuery()
+        Dim screen = Open(Of frmPatFile)(main.mnuPatients)
+        screen.cmbGenitic.SelectedIndex = 1
+        Application.DoEvents()
+        Dim ethnic = Application.OpenForms.OfType(Of frmGenetic)().Single()
+        ethnic.txtDisease.Text = "BALTIC"
+        ethnic.cmdSave.PerformClick()
+        ethnic.Close()
+        Assert.Contains("BALTIC", Names(screen.cmbGenitic))
+    End Sub
+
+    <Fact>
     Sub Diseases_are_added_and_deleted_but_the_protected_one_stays()
         Dim screen = OpenPatients()
         ClickOn(screen.PicAddNewDisease)
