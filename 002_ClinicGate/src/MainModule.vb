@@ -45,6 +45,7 @@ Module MainModule
         command.Connection = cn
         adapter.SelectCommand = command
     End Sub
+
     ''' <summary>How a file number is made: not at all, typed by the user, or counted up.</summary>
     Public Enum FileNoType
         FileNoNone
@@ -182,7 +183,8 @@ Module MainModule
         If kind <> FileNoType.FileNoAuto Then Return ""
         Dim last As Long = 0
         Dim numbers As New OleDb.OleDbCommand
-        Connect(numbers, New OleDb.OleDbDataAdapter, Nothing, strTable)
+        State()
+        numbers.Connection = cn
         numbers.CommandText = "select " & strColumn & " from " & strTable & " where " & strColumn & " like ?"
         numbers.Parameters.AddWithValue("@prefix", prefix & "%")
         Dim reader As DbDataReader = numbers.ExecuteReader()
