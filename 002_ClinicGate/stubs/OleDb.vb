@@ -9,7 +9,6 @@ Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Public Class OleDbConnection
-    Implements IDisposable
     Public Property ConnectionString As String
     Friend Sqlite As SqliteConnection
 
@@ -51,11 +50,6 @@ Public Class OleDbConnection
         If Sqlite IsNot Nothing Then Sqlite.Dispose()
         Sqlite = Nothing
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Sqlite IsNot Nothing Then Sqlite.Dispose()
-        Sqlite = Nothing
-    End Sub
 End Class
 
 ''' <summary>The parameters of a command, bound in order to the ? markers as OLE DB binds them.</summary>
@@ -75,7 +69,6 @@ Public Class OleDbParameterCollection
 End Class
 
 Public Class OleDbCommand
-    Implements IDisposable
     Public Property CommandText As String
     Public Property Connection As OleDbConnection
     Public ReadOnly Property Parameters As New OleDbParameterCollection
@@ -105,11 +98,7 @@ Public Class OleDbCommand
 
     Public Function ExecuteNonQuery() As Integer
         Using c As SqliteCommand = ToSqlite()
-            Try
-                Return c.ExecuteNonQuery()
-            Catch ex As SqliteException
-                Throw New InvalidOperationException(ex.Message & ": " & c.CommandText, ex)
-            End Try
+            Return c.ExecuteNonQuery()
         End Using
     End Function
 
@@ -136,9 +125,6 @@ Public Class OleDbCommand
         End Using
         Return t.CreateDataReader()
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-    End Sub
 End Class
 
 Public Class OleDbDataAdapter
