@@ -25,8 +25,8 @@ Public Class ChargeTests
     Sub Opening_fills_the_lists_and_proposes_the_code()
         Dim screen = OpenCharges()
         Assert.Equal("C1", screen.Txtcode.Text)
-        Assert.Equal({"General"}, screen.ClbDepartment.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-        Assert.Equal({"-Select-", "CBC"}.Skip(1), screen.cmbLab.Items.Cast(Of Object).Skip(1).Select(Function(i) i.ToString()))
+        Assert.Equal({"General"}, Names(screen.ClbDepartment))
+        Assert.Equal({"CBC"}, Names(screen.cmbLab).Skip(1))
         Assert.True(screen.txtTreatment.Visible)
         screen.cmbCharge.SelectedIndex = 1
         Assert.False(screen.txtTreatment.Visible)

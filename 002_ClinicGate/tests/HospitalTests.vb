@@ -1,12 +1,6 @@
 ''' <summary>The hospital's structure (FrmHosptal), as Main opens it.</summary>
 <Collection("Program")>
 Public Class HospitalTests
-    Private Shared Function Pick(ByVal combo As ComboBox, ByVal text As String) As Integer
-        combo.SelectedIndex = combo.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList().IndexOf(text)
-        Application.DoEvents()
-        Return combo.SelectedIndex
-    End Function
-
     ''' <summary>Adds floor F1, ward W1 in department General and room R1 through their panels.</summary>
     Private Shared Function Build() As FrmHosptal
         Dim screen = Open(Of FrmHosptal)(Start().mnuHospital)
@@ -37,7 +31,7 @@ Public Class HospitalTests
         Assert.Equal({"GENERAL MEDICINE"}, Query("select Department from DoctorDepartments").Cast(Of String))
         Pick(screen.CmbDepartment, "GENERAL MEDICINE")
         Assert.True(Pick(screen.CmbFloor, "F1") > 0)
-        Assert.Equal({"W1"}, screen.CmbWard.Items.Cast(Of Object).Skip(1).Select(Function(i) i.ToString()))
+        Assert.Equal({"W1"}, Names(screen.CmbWard).Skip(1))
     End Sub
 
     <Fact>

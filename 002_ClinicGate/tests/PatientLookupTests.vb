@@ -5,11 +5,6 @@ Public Class PatientLookupTests
         Return Open(Of frmPatFile)(Start().mnuPatients)
     End Function
 
-    Private Function Names(ByVal list As ListControl) As String()
-        Dim items As IEnumerable = If(TypeOf list Is ComboBox, CType(CType(list, ComboBox).Items, IEnumerable), CType(list, ListBox).Items)
-        Return items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
-    End Function
-
     <Fact>
     Sub Ethnic_groups_are_added_and_deleted_from_their_panel()
         Dim screen = OpenPatients()
@@ -70,10 +65,10 @@ Public Class PatientLookupTests
         screen.TextBox2.Text = "Ireland"
         screen.Button5.PerformClick()
         Assert.Contains("Ireland", Names(screen.cmbCountry))
-        screen.cmbNationality.SelectedIndex = Array.IndexOf(Names(screen.cmbNationality), "Irish")
+        Pick(screen.cmbNationality, "Irish")
         Answer(DialogResult.Yes)
         ClickOn(screen.PictureBox1)
-        screen.cmbCountry.SelectedIndex = Array.IndexOf(Names(screen.cmbCountry), "Ireland")
+        Pick(screen.cmbCountry, "Ireland")
         Answer(DialogResult.Yes)
         ClickOn(screen.PictureBox3)
         Assert.DoesNotContain("Irish", Query("select location from PATIENT_NATIONALITY").Cast(Of String))

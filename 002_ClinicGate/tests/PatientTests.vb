@@ -21,7 +21,7 @@ Public Class PatientTests
     Sub Opening_fills_the_lists_and_proposes_the_next_file_number()
         Dim screen = OpenPatients()
         Assert.Equal("P1", screen.txtFile.Text)
-        Assert.Equal({"Select", "-Add New-", "JOHN DOE"}, screen.cmbDoctor.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Assert.Equal({"Select", "-Add New-", "JOHN DOE"}, Names(screen.cmbDoctor))
         Assert.Equal("Select All", screen.clbDisease.Items(0).ToString())
         Assert.Equal(5, screen.clbDisease.Items.Count)
     End Sub

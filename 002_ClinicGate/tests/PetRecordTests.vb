@@ -119,8 +119,8 @@ Public Class PetRecordTests
             screen.nCurr.Text = "TETANUS"
             Answer(DialogResult.No)
             screen.cmdAdd.PerformClick()
-            Assert.Contains("TETANUS", screen.CmbVaccination.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-            screen.CmbVaccination.SelectedIndex = screen.CmbVaccination.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList().IndexOf("TETANUS")
+            Assert.Contains("TETANUS", Names(screen.CmbVaccination))
+            Pick(screen.CmbVaccination, "TETANUS")
             Answer(DialogResult.Yes)
             ClickOn(screen.PicDelete)
             Assert.Equal({"RABIES"}, Query("select Vaccination_name from Vaccination").Cast(Of String))
@@ -137,6 +137,6 @@ Public Class PetRecordTests
         Dim staff = Application.OpenForms.OfType(Of frmDoctorStuff)().Single()
         Assert.Same(screen.MdiParent, staff.MdiParent)
         staff.Close()
-        Assert.Equal({"Select", "-Add New-", "JOHN DOE"}, screen.cmbDoctor.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Assert.Equal({"Select", "-Add New-", "JOHN DOE"}, Names(screen.cmbDoctor))
     End Sub
 End Class

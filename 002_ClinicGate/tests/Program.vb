@@ -82,6 +82,19 @@ Module Program
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The texts a list shows.</summary>
+    Function Names(ByVal list As ListControl) As String()
+        Dim items As IEnumerable = If(TypeOf list Is ComboBox, CType(CType(list, ComboBox).Items, IEnumerable), CType(list, ListBox).Items)
+        Return items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
+    ''' <summary>Selects the item that shows text, as the user does.</summary>
+    Function Pick(ByVal combo As ComboBox, ByVal text As String) As Integer
+        combo.SelectedIndex = Array.IndexOf(Names(combo), text)
+        Application.DoEvents()
+        Return combo.SelectedIndex
+    End Function
+
     ''' <summary>Runs a query on the program's database and returns its first column.</summary>
     Function Query(ByVal sql As String) As List(Of Object)
         Dim c As New OleDb.OleDbCommand With {.Connection = cn, .CommandText = sql}

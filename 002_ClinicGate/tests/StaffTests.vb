@@ -10,7 +10,7 @@ Public Class StaffTests
         screen.cmbTitle.SelectedIndex = 1
         screen.txtFirstname.Text = first
         screen.txtLastName.Text = "ROE"
-        screen.cmbDesignation.SelectedIndex = Array.IndexOf(screen.cmbDesignation.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray(), "Doctor")
+        Pick(screen.cmbDesignation, "Doctor")
         screen.cmbdepartment.SelectedIndex = 1
         screen.cmbSpeciality.SelectedIndex = 1
         screen.TXTEmail.Text = email
@@ -29,7 +29,7 @@ Public Class StaffTests
         Assert.Equal("-Select-", screen.CmbFrom.Items(0))
         Assert.Equal("08:00", screen.CmbFrom.Items(1))
         Assert.Equal("18:00", screen.CmbFrom.Items(screen.CmbFrom.Items.Count - 1))
-        Assert.Equal({"Select", "JOHN DOE"}, screen.clbDoctors.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Assert.Equal({"Select", "JOHN DOE"}, Names(screen.clbDoctors))
     End Sub
 
     <Fact>
@@ -75,7 +75,7 @@ Public Class StaffTests
     Sub The_list_is_searched_cleared_and_printed()
         Dim screen = OpenStaff()
         Save(screen, "MARY")
-        screen.cmbDesiSearch.SelectedIndex = Array.IndexOf(screen.cmbDesiSearch.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray(), "Nurse")
+        Pick(screen.cmbDesiSearch, "Nurse")
         screen.cmdSearch.PerformClick()
         Assert.Equal(0, screen.gridDoctorStuff.Rows.Count)
         screen.cmdClear.PerformClick()
@@ -96,21 +96,21 @@ Public Class StaffTests
         screen.nCurr.Text = "Pharmacist"
         screen.cmdAdd.PerformClick()
         Assert.Contains("Pharmacist", Query("select desig_name from DESIGNATIONS").Cast(Of String))
-        screen.cmbDesignation.SelectedIndex = Array.IndexOf(screen.cmbDesignation.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray(), "Pharmacist")
+        Pick(screen.cmbDesignation, "Pharmacist")
         Answer(DialogResult.OK)
         ClickOn(screen.PicDelete)
         Assert.DoesNotContain("Pharmacist", Query("select desig_name from DESIGNATIONS").Cast(Of String))
         ClickOn(screen.PictureBox4)
         screen.DCurr.Text = "Surgery"
         screen.btnDepartment.PerformClick()
-        Assert.Contains("Surgery", screen.cmbdepartment.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Assert.Contains("Surgery", Names(screen.cmbdepartment))
         ClickOn(screen.PictureBox2)
         screen.SCurr.Text = "Cardiology"
         screen.btnSpecialty.PerformClick()
         Assert.Contains("Cardiology", Query("select dept_name from DEPARTMENTS").Cast(Of String))
-        screen.cmbdepartment.SelectedIndex = Array.IndexOf(screen.cmbdepartment.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray(), "General")
-        Assert.Equal({"Select", "General Practice"}, screen.cmbSpeciality.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-        screen.cmbdepartment.SelectedIndex = Array.IndexOf(screen.cmbdepartment.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray(), "Surgery")
+        Pick(screen.cmbdepartment, "General")
+        Assert.Equal({"Select", "General Practice"}, Names(screen.cmbSpeciality))
+        Pick(screen.cmbdepartment, "Surgery")
         Answer(DialogResult.OK)
         ClickOn(screen.PictureBox3)
         Assert.DoesNotContain("Surgery", Query("select Department from DoctorDepartments").Cast(Of String))
