@@ -4,13 +4,6 @@
 Public Class Main
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        OpenDatabase()
-        State()
-        cmd.CommandText = "select All_Doctors from Rights where rightsId = 47"
-        All_Doctors = cmd.ExecuteScalar().ToString()
-        Doctors_Ava.AvailableDoc()
-        ' With no login screen, the user is the first doctor on duty.
-        EmpId = Val(Doctors_Ava.allEmp.Split(","c)(0))
         Me.Text = msgTitle
     End Sub
 

@@ -30,6 +30,19 @@ Module MainModule
         Next
     End Sub
 
+    ''' <summary>The start, before Main shows: makes the database if it is missing, loads All_Doctors and
+    ''' the doctors on duty. False when nobody is on duty, and the program then ends.</summary>
+    Public Function StartUp() As Boolean
+        OpenDatabase()
+        State()
+        cmd.CommandText = "select All_Doctors from Rights where rightsId = 47"
+        All_Doctors = cmd.ExecuteScalar().ToString()
+        Doctors_Ava.AvailableDoc()
+        ' With no login screen, the user is the first doctor on duty.
+        EmpId = Val(Doctors_Ava.allEmp.Split(","c)(0))
+        Return Doctors_Ava.allEmp <> ""
+    End Function
+
     ''' <summary>Opens the shared connection if it is closed and binds cmd to it.</summary>
     Public Sub State()
         If cn.State <> ConnectionState.Open Then
@@ -84,10 +97,10 @@ Module MainModule
         Next
     End Sub
 
-    ''' <summary>False when a text box holds a quote, which the SQL built from it cannot take.</summary>
+    ''' <summary>False when a shown text box holds a quote, which the SQL built from it cannot take.</summary>
     Public Function TextValidation(ByVal frm As Control) As Boolean
         For Each c As Control In frm.Controls
-            If TypeOf c Is TextBox AndAlso c.Text.Contains("'") Then
+            If TypeOf c Is TextBox AndAlso c.Visible AndAlso c.Text.Contains("'") Then
                 MsgBox("The character ' is not allowed here.", MsgBoxStyle.Exclamation, Clinic)
                 Return False
             End If
@@ -120,9 +133,10 @@ Module MainModule
         Return UCase(text)
     End Function
 
-    ''' <summary>Closes an open report window, so that the next frmReport.Show builds its report again.</summary>
+    ''' <summary>Closes an open report window, so that the next frmReport or frmphotoreport Show builds its report again.</summary>
     Public Sub ReportState()
         If My.Application.OpenForms.OfType(Of frmReport)().Any() Then frmReport.Close()
+        If My.Application.OpenForms.OfType(Of frmphotoreport)().Any() Then frmphotoreport.Close()
     End Sub
 
     ''' <summary>Closes every other screen of Main but frm. opened tells the screen that frm opens
@@ -139,9 +153,9 @@ Module MainModule
         frm.Location = New Point(0, 0)
     End Sub
 
-    ''' <summary>Brings every open window back to its normal size.</summary>
+    ''' <summary>Brings every screen inside Main back to its normal size.</summary>
     Public Sub Normalizeall()
-        For Each f As Form In My.Application.OpenForms
+        For Each f As Form In Main.MdiChildren
             f.WindowState = FormWindowState.Normal
         Next
     End Sub
@@ -153,18 +167,18 @@ Module MainModule
         End Using
     End Sub
 
-    ''' <summary>Patients whose file number or mobile (numeric) or first or last name (nameField 0
-    ''' or 1) starts with text; records 0 is all, then 10, 20, 100, 500. Columns: id, name,
+    ''' <summary>Patients whose file number or mobile (numeric), or file number or first or last name
+    ''' (nameField 0 or 1) starts with text; records 0 is all, then 10, 20, 100, 500. Columns: id, name,
     ''' mobile, file number, first name, last name.</summary>
     Public Function PatientSearch(ByVal numeric As Boolean, ByVal nameField As Integer, ByVal records As Integer, ByVal text As String) As DataTable
         Dim top As String = ""
         Dim counts() As Integer = {0, 10, 20, 100, 500}
         If records > 0 AndAlso records < counts.Length Then top = "TOP " & counts(records) & " "
-        Dim where As String = "patient_firstname like ?"
+        Dim where As String = "patient_firstname like ? or patient_regno like ?"
         If numeric Then
             where = "patient_regno like ? or patient_mobile like ?"
         ElseIf nameField = 1 Then
-            where = "patient_lastname like ?"
+            where = "patient_lastname like ? or patient_regno like ?"
         End If
         Dim search As New OleDb.OleDbCommand
         Dim adapter As New OleDb.OleDbDataAdapter
@@ -172,7 +186,7 @@ Module MainModule
         Connect(search, adapter, dt, "PATIENT_DETAILS")
         search.CommandText = "select " & top & "patientId, patient_firstname+' '+patient_lastname as PatientName, patient_mobile, patient_regno, patient_firstname, patient_lastname from PATIENT_DETAILS where " & where & " order by patient_regno"
         search.Parameters.AddWithValue("@text", text & "%")
-        If numeric Then search.Parameters.AddWithValue("@text", text & "%")
+        search.Parameters.AddWithValue("@text", text & "%")
         adapter.Fill(dt)
         Return dt
     End Function

@@ -76,7 +76,7 @@ Partial Public Class frmPatFile
         firstLoad7 = 0
         NameS = 0
 
-        RMadule.LoadCombo(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", 0)
+        RMadule.LoadComboAdd(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", "-Add New-", 0)
         RMadule.LoadCombo(cmbSeDoctor, "EMPLOYEES", "select empId as code,emp_firstname+' '+emp_lastname as name from EMPLOYEES where emp_designation<>2  And empId In (" & Doctors_Ava.allEmp & ") order by emp_firstname", "-Select-", 0)
         RMadule.LoadCombo(cmbSeGroup, "groubs", "select groub_id as code,groub_name as name from groubs order by groub_name", "-Select-", 0)
         RMadule.LoadCombo(cmbSeInsuCo, "Patient_Insurances", "select InsId as code,Ins_name as name from Patient_Insurances order by Ins_name", "-Select-", 0)

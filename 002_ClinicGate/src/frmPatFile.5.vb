@@ -113,11 +113,12 @@ Partial Public Class frmPatFile
 
     ''' <summary>
     ''' NoName picks the report family: 0 after a PatientRelation search, 1 after a PatDet view
-    ''' search. groupType 3 means city in the first family and nationality in the second, and a
-    ''' groupType above 8 opens no report.
+    ''' search. groupType, the Group By choice, 3 means city in the first family and nationality in
+    ''' the second, and a groupType above 8 opens no report.
     ''' </summary>
     Private Sub cmdPriList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPriList.Click
         ReportState()
+        groupType = cmbGroupBy.SelectedIndex
         Me.Cursor = Cursors.WaitCursor
 
         If NoName = 0 Then

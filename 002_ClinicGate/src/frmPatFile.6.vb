@@ -457,7 +457,7 @@ Partial Public Class frmPatFile
         End If
         ' Reloads the ethnicity list so the new entry can be chosen at once.
         cmbGenitic.Items.Clear()
-        LoadCombo(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", 0)
+        LoadComboAdd(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", "-Add New-", 0)
         PnlEthnic.Visible = False
         txtEthnic.Text = ""
     End Sub

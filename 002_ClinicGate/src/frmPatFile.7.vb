@@ -46,7 +46,7 @@ Partial Public Class frmPatFile
             cmd.ExecuteNonQuery()
 
             MsgBox(msgDeleted, MsgBoxStyle.OkOnly, msgTitle)
-            LoadCombo(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", 0)
+            LoadComboAdd(cmbGenitic, "Genitic", "select id as code,Genitic as name from Genitic order by Genitic", "-Select-", "-Add New-", 0)
         Else
             Exit Sub
         End If

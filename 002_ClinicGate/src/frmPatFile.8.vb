@@ -24,8 +24,9 @@ Partial Public Class frmPatFile
         pbPatient.ImageLocation = ""
         pbPatient.Image = Nothing
         pPoss.Visible = False
+        ofdPatientPhoto.FileName = ""
         Err.Clear()
-        loadClinicData()
+        txtFile.Text = Gfn_GenerateFileNo("patient_details", "patient_regno", Gd_Patient_File_No, Gs_Patient_File_Prefix)
         FormValidate(Me)
         cmdSave.Enabled = True
         cmdEdit.Enabled = False
@@ -47,51 +48,65 @@ Partial Public Class frmPatFile
     Private Sub gridPatient_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridPatient.CellClick
         If e.RowIndex < 0 Then Exit Sub
         clearME()
-        Dim row As DataGridViewCellCollection = gridPatient.Rows(e.RowIndex).Cells
-        Dim text = Function(i As Integer) IIf(IsDBNull(row(i).Value), "", row(i).Value).ToString()
-        Dim code = Function(i As Integer) Val(IIf(IsDBNull(row(i).Value), 0, row(i).Value))
-        patientId = code(0)
-        txtFile.Text = text(1)
-        txtPhone.Text = text(4)
-        txtMobile.Text = text(5)
-        txtFirstname.Text = text(8)
-        txtMI.Text = text(9)
-        txtLastName.Text = text(10)
-        SelectCombo(cmbTitle, code(11))
-        txtFax.Text = text(12)
-        SelectCombo(cmbSex, code(13))
-        SelectCombo(cmbDoctor, code(14))
-        If Not IsDBNull(row(15).Value) Then dtpBirth.Value = row(15).Value
-        txtAddress1.Text = text(17)
-        txtAddress2.Text = text(18)
-        txtZip.Text = text(19)
-        txtCity.Text = text(20)
-        txtState.Text = text(21)
-        SelectCombo(cmbCountry, code(22))
-        SelectCombo(cmbNationality, code(23))
-        txtEmail.Text = text(24)
-        SelectCombo(cmbInsurance, code(25))
-        txtInsurance.Text = text(26)
-        SelectCombo(cmbReferral, code(27))
-        SelectCombo(cmbGroup, code(28))
-        txtMedication.Text = text(29)
-        SelectCombo(cmbGenitic, code(30))
-        For Each id As String In text(31).Split(","c)
-            If id <> "" Then CheckItem(clbDisease, True, Val(id))
-        Next
-        imageCell = text(32)
-        ImagePath = imageCell
-        If imageCell <> "" Then pbPatient.ImageLocation = imageCell
-        txtNotes.Text = text(33)
-        SelectCombo(cmbmarital, code(42))
-        txtemployeer.Text = text(43)
-        txtoccupation.Text = text(44)
-        txtCompanyNo.Text = text(45)
-        txtSSN.Text = text(46)
-        SelectCombo(Cmbrelation, code(47))
-        SelectCombo(CmbOtherStatus, code(48))
-        txtSchools.Text = text(49)
-        txtInsPlan.Text = text(50)
+        With gridPatient.Rows(e.RowIndex)
+            patientId = Val(.Cells(0).Value.ToString)
+            txtFile.Text = .Cells(1).Value.ToString
+            txtPhone.Text = .Cells(4).Value.ToString
+            txtMobile.Text = .Cells(5).Value.ToString
+            txtFirstname.Text = .Cells(8).Value.ToString
+            txtMI.Text = .Cells(9).Value.ToString
+            txtLastName.Text = .Cells(10).Value.ToString
+            SelectCombo(cmbTitle, Val(.Cells(11).Value.ToString))
+            txtFax.Text = .Cells(12).Value.ToString
+            SelectCombo(cmbSex, Val(.Cells(13).Value.ToString))
+            SelectCombo(cmbDoctor, Val(.Cells(14).Value.ToString))
+            If Not IsDBNull(.Cells(15).Value) Then dtpBirth.Value = .Cells(15).Value
+            txtAddress1.Text = .Cells(17).Value.ToString
+            txtAddress2.Text = .Cells(18).Value.ToString
+            txtZip.Text = .Cells(19).Value.ToString
+            txtCity.Text = .Cells(20).Value.ToString
+            txtState.Text = .Cells(21).Value.ToString
+            SelectCombo(cmbCountry, Val(.Cells(22).Value.ToString))
+            SelectCombo(cmbNationality, Val(.Cells(23).Value.ToString))
+            txtEmail.Text = .Cells(24).Value.ToString
+            SelectCombo(cmbInsurance, Val(.Cells(25).Value.ToString))
+            txtInsurance.Text = .Cells(26).Value.ToString
+            SelectCombo(cmbReferral, Val(.Cells(27).Value.ToString))
+            SelectCombo(cmbGroup, Val(.Cells(28).Value.ToString))
+            txtMedication.Text = .Cells(29).Value.ToString
+            SelectCombo(cmbGenitic, Val(.Cells(30).Value.ToString))
+            ' Save writes "Select All" as the disease id 0.
+            For Each id As String In .Cells(31).Value.ToString.Split(",")
+                If id = "0" Then
+                    For i As Integer = 0 To clbDisease.Items.Count - 1
+                        clbDisease.SetItemChecked(i, True)
+                    Next
+                ElseIf id <> "" Then
+                    CheckItem(clbDisease, True, Val(id))
+                End If
+            Next
+            imageCell = .Cells(32).Value.ToString
+            ImagePath = imageCell
+            If imageCell <> "" Then pbPatient.ImageLocation = imageCell
+            txtNotes.Text = .Cells(33).Value.ToString
+            SelectCombo(cmbmarital, Val(.Cells(42).Value.ToString))
+            txtemployeer.Text = .Cells(43).Value.ToString
+            txtoccupation.Text = .Cells(44).Value.ToString
+            txtCompanyNo.Text = .Cells(45).Value.ToString
+            txtSSN.Text = .Cells(46).Value.ToString
+            SelectCombo(Cmbrelation, Val(.Cells(47).Value.ToString))
+            SelectCombo(CmbOtherStatus, Val(.Cells(48).Value.ToString))
+            txtSchools.Text = .Cells(49).Value.ToString
+            txtInsPlan.Text = .Cells(50).Value.ToString
+        End With
+        ' The list has no entry date, so it is read from the patient's row.
+        State()
+        cmd.CommandText = "select patient_entrydate from patient_details where patientId=?"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("?", patientId)
+        Dim entry As Object = cmd.ExecuteScalar
+        cmd.Parameters.Clear()
+        If IsDate(entry) Then dtpEntry.Value = CDate(entry)
         cmdSave.Enabled = False
         cmdEdit.Enabled = True
         cmdDelete.Enabled = True
@@ -104,18 +119,23 @@ Partial Public Class frmPatFile
     ''' </summary>
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         If patientId = 0 Then Exit Sub
-        If Not TextValidation(Me) Then Exit Sub
-        Dim blanks As New List(Of KeyValuePair(Of Control, Boolean)) From {
-            New KeyValuePair(Of Control, Boolean)(cmbTitle, cmbTitle.SelectedIndex = 0),
-            New KeyValuePair(Of Control, Boolean)(txtFirstname, txtFirstname.Text = ""),
-            New KeyValuePair(Of Control, Boolean)(txtLastName, txtLastName.Text = ""),
-            New KeyValuePair(Of Control, Boolean)(txtFile, txtFile.Text = "")}
-        For Each blank In blanks
-            If blank.Value Then
-                Err.SetError(blank.Key, "Cannot leave this Field blank")
-                Exit Sub
-            End If
-        Next
+        If TextValidation(Me) = False Then Exit Sub
+        If cmbTitle.SelectedIndex = 0 Then
+            Err.SetError(cmbTitle, "Cannot leave this Field blank")
+            Exit Sub
+        End If
+        If txtFirstname.Text = "" Then
+            Err.SetError(txtFirstname, "Cannot leave this Field blank")
+            Exit Sub
+        End If
+        If txtLastName.Text = "" Then
+            Err.SetError(txtLastName, "Cannot leave this Field blank")
+            Exit Sub
+        End If
+        If txtFile.Text = "" Then
+            Err.SetError(txtFile, "Cannot leave this Field blank")
+            Exit Sub
+        End If
         Err.Clear()
         State()
         cmd.CommandText = "select patient_regno from patient_details where patient_regno=? and patientId<>?"
@@ -131,46 +151,86 @@ Partial Public Class frmPatFile
             Exit Sub
         End If
         Dr.Close()
-        blanks = New List(Of KeyValuePair(Of Control, Boolean)) From {
-            New KeyValuePair(Of Control, Boolean)(cmbSex, cmbSex.SelectedIndex = 0),
-            New KeyValuePair(Of Control, Boolean)(cmbDoctor, cmbDoctor.SelectedIndex = 0),
-            New KeyValuePair(Of Control, Boolean)(txtMobile, txtMobile.Text = "")}
-        For Each blank In blanks
-            If blank.Value Then
-                Err.SetError(blank.Key, "Cannot leave this Field blank")
-                Exit Sub
-            End If
-        Next
+        If cmbSex.SelectedIndex = 0 Then
+            Err.SetError(cmbSex, "Cannot leave this Field blank")
+            Exit Sub
+        End If
+        If cmbDoctor.SelectedIndex = 0 Then
+            Err.SetError(cmbDoctor, "Cannot leave this Field blank")
+            Exit Sub
+        End If
+        If txtMobile.Text = "" Then
+            Err.SetError(txtMobile, "Cannot leave this Field blank")
+            Exit Sub
+        End If
         If clbDisease.CheckedItems.Count = 0 Then
             Err.SetError(Label23, "Please check one at least")
             Exit Sub
         End If
         Err.Clear()
 
+        ' A photo chosen since the pick is copied over the patient's photo.
         If ClearI = 1 Then ImagePath = ""
         Try
-            If ImagePath <> "" AndAlso ofdPatientPhoto.FileName <> "" AndAlso ImagePath <> imageCell Then
+            If ImagePath <> "" And ofdPatientPhoto.FileName <> "" Then
                 IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(ImagePath))
                 IO.File.Copy(ofdPatientPhoto.FileName, ImagePath, True)
             End If
         Catch ex As Exception
         End Try
 
+        Dim countunt As Integer
         Dim diseases As String = ""
-        If clbDisease.GetItemChecked(0) Then
+        If clbDisease.GetItemChecked(0) = True Then
             diseases = "0,"
         Else
-            For Each item As Object In clbDisease.CheckedItems
-                diseases &= GetItemData(clbDisease, clbDisease.Items.IndexOf(item)) & ","
+            For countunt = 0 To clbDisease.CheckedItems.Count - 1
+                diseases = diseases & GetItemData(clbDisease, clbDisease.Items.IndexOf(clbDisease.CheckedItems(countunt))) & ","
             Next
         End If
 
         State()
         cmd.CommandText = "update patient_details set patient_title=?,patient_firstname=?,patient_lastname=?,patient_mi=?,patient_regno=?,patient_phone=?,patient_fax=?,patient_mobile=?,patient_sex=?,patient_doctor=?,patient_entrydate=?,patient_dob=?,patient_address1=?,patient_address2=?,patient_zip=?,patient_city=?,patient_state=?,patient_country=?,patient_nationality=?,patient_email=?,patient_insurance=?,patient_insurance_no=?,patient_reference=?,patient_group=?,patient_medication=?,patient_disease=?,patient_genitic=?,patient_image=?,patinet_notes=?,Patient_Marital=?,Patient_employeer=?,Patient_occupation=?,CompanyNo=?,SSN=?,RelationId=?,Other_StatusId=?,Patient_Schools=?,Patient_InsuPlan=? where patientId=?"
         cmd.Parameters.Clear()
-        For Each value As Object In New Object() {GetItemData(cmbTitle), Trim(txtFirstname.Text), Trim(txtLastName.Text), Trim(txtMI.Text), Trim(txtFile.Text), Trim(txtPhone.Text), Trim(txtFax.Text), Trim(txtMobile.Text), GetItemData(cmbSex), GetItemData(cmbDoctor), Format(dtpEntry.Value, LocalFormat), Format(dtpBirth.Value, LocalFormat), Trim(txtAddress1.Text), Trim(txtAddress2.Text), Trim(txtZip.Text), Trim(txtCity.Text), Trim(txtState.Text), GetItemData(cmbCountry), GetItemData(cmbNationality), Trim(txtEmail.Text), GetItemData(cmbInsurance), Trim(txtInsurance.Text), GetItemData(cmbReferral), GetItemData(cmbGroup), Trim(txtMedication.Text), diseases, GetItemData(cmbGenitic), If(ImagePath, ""), Trim(txtNotes.Text), GetItemData(cmbmarital), txtemployeer.Text, txtoccupation.Text, txtCompanyNo.Text, txtSSN.Text, GetItemData(Cmbrelation), GetItemData(CmbOtherStatus), txtSchools.Text, txtInsPlan.Text, patientId}
-            cmd.Parameters.AddWithValue("?", value)
-        Next
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbTitle))
+        cmd.Parameters.AddWithValue("?", Trim(txtFirstname.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtLastName.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtMI.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtFile.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtPhone.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtFax.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtMobile.Text))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbSex))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbDoctor))
+        cmd.Parameters.AddWithValue("?", Format(dtpEntry.Value, LocalFormat))
+        cmd.Parameters.AddWithValue("?", Format(dtpBirth.Value, LocalFormat))
+        cmd.Parameters.AddWithValue("?", Trim(txtAddress1.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtAddress2.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtZip.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtCity.Text))
+        cmd.Parameters.AddWithValue("?", Trim(txtState.Text))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbCountry))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbNationality))
+        cmd.Parameters.AddWithValue("?", Trim(txtEmail.Text))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbInsurance))
+        cmd.Parameters.AddWithValue("?", Trim(txtInsurance.Text))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbReferral))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbGroup))
+        cmd.Parameters.AddWithValue("?", Trim(txtMedication.Text))
+        cmd.Parameters.AddWithValue("?", diseases)
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbGenitic))
+        cmd.Parameters.AddWithValue("?", If(ImagePath, ""))
+        cmd.Parameters.AddWithValue("?", Trim(txtNotes.Text))
+        cmd.Parameters.AddWithValue("?", GetItemData(cmbmarital))
+        cmd.Parameters.AddWithValue("?", txtemployeer.Text)
+        cmd.Parameters.AddWithValue("?", txtoccupation.Text)
+        cmd.Parameters.AddWithValue("?", txtCompanyNo.Text)
+        cmd.Parameters.AddWithValue("?", txtSSN.Text)
+        cmd.Parameters.AddWithValue("?", GetItemData(Cmbrelation))
+        cmd.Parameters.AddWithValue("?", GetItemData(CmbOtherStatus))
+        cmd.Parameters.AddWithValue("?", txtSchools.Text)
+        cmd.Parameters.AddWithValue("?", txtInsPlan.Text)
+        cmd.Parameters.AddWithValue("?", patientId)
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
         cmd.CommandText = "delete from patient_diseases where patientid=?"
@@ -178,9 +238,9 @@ Partial Public Class frmPatFile
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
         cmd.CommandText = "insert into patient_diseases (patientid,diseaseid) values(?,?)"
-        For Each item As Object In clbDisease.CheckedItems
+        For countunt = 0 To clbDisease.CheckedItems.Count - 1
             cmd.Parameters.AddWithValue("?", patientId)
-            cmd.Parameters.AddWithValue("?", GetItemData(clbDisease, clbDisease.Items.IndexOf(item)))
+            cmd.Parameters.AddWithValue("?", GetItemData(clbDisease, clbDisease.Items.IndexOf(clbDisease.CheckedItems(countunt))))
             cmd.ExecuteNonQuery()
             cmd.Parameters.Clear()
         Next

@@ -13,12 +13,14 @@ Public Class PatientLookupTests
         screen.txtEthnic.Text = "Nordic"
         Answer(DialogResult.No)
         screen.Button2.PerformClick()
-        Assert.Contains("NORDIC", Names(screen.cmbGenitic).Select(AddressOf UCase))
-        screen.cmbGenitic.SelectedIndex = 1
+        Assert.Equal({"SELECT", "-ADD NEW-", "NORDIC"}, Names(screen.cmbGenitic).Select(AddressOf UCase))
+        screen.cmbGenitic.SelectedIndex = 2
+        Application.DoEvents()
+        Assert.Empty(Application.OpenForms.OfType(Of frmGenetic)())
         Answer(DialogResult.Yes)
         ClickOn(screen.PicDeleteEthnic)
         Assert.Empty(Query("select Genitic from Genitic"))
-        Assert.Equal({"Select"}, Names(screen.cmbGenitic))
+        Assert.Equal({"Select", "-Add New-"}, Names(screen.cmbGenitic))
     End Sub
 
     <Fact>
@@ -76,7 +78,7 @@ Public Class PatientLookupTests
     End Sub
 
     <Fact>
-    Sub A_photo_is_uploaded_and_saved_with_the_patient()
+    Sub A_photo_is_uploaded_saved_with_the_patient_and_replaced_on_edit()
         Dim screen = OpenPatients()
         screen.ofdPatientPhoto.FileName = IO.Path.Combine(appPath, "Images", "null.jpg")
         screen.cmdUpload.PerformClick()
@@ -92,6 +94,16 @@ Public Class PatientLookupTests
         Dim stored = CStr(Query("select patient_image from PATIENT_DETAILS").Single())
         Assert.EndsWith("P1.jpg", stored)
         Assert.True(IO.File.Exists(stored.Replace("\", "/")))
+        screen.cmdSearch.PerformClick()
+        ClickCell(screen.gridPatient, 0)
+        Dim other = IO.Path.Combine(IO.Path.GetTempPath(), "other.jpg")
+        Using photo As New Drawing.Bitmap(3, 3)
+            photo.Save(other, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        screen.ofdPatientPhoto.FileName = other
+        screen.cmdUpload.PerformClick()
+        screen.cmdEdit.PerformClick()
+        Assert.Equal(IO.File.ReadAllBytes(other), IO.File.ReadAllBytes(stored.Replace("\", "/")))
     End Sub
 
     <Fact>

@@ -17,6 +17,11 @@ Public Class PatientTests
         screen.cmdSave.PerformClick()
     End Sub
 
+    ''' <summary>The row of the list that shows the patient with this first name.</summary>
+    Private Function RowOf(ByVal screen As frmPatFile, ByVal first As String) As Integer
+        Return screen.gridPatient.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(8).Value) = first).Index
+    End Function
+
     <Fact>
     Sub Opening_fills_the_lists_and_proposes_the_next_file_number()
         Dim screen = OpenPatients()
@@ -91,6 +96,42 @@ Public Class PatientTests
     End Sub
 
     <Fact>
+    Sub An_older_patient_and_a_patient_found_by_search_are_picked()
+        Dim main = Start()
+        Dim screen = Open(Of frmPatFile)(main.mnuPatients)
+        screen.dtpEntry.Value = Today.AddDays(-10)
+        Save(screen, "ANNA", "0501")
+        Save(screen, "BEN", "0777")
+        screen.Close()
+        screen = Open(Of frmPatFile)(main.mnuPatients)
+        ClickCell(screen.gridPatient, RowOf(screen, "ANNA"))
+        Assert.Equal("ANNA", screen.txtFirstname.Text)
+        screen.cmbpn.SelectedIndex = 0
+        screen.txtSePatient.Text = "BEN"
+        ClickCell(screen.gridResult, 0)
+        screen.cmdSearch.PerformClick()
+        ClickCell(screen.gridPatient, 0)
+        Assert.Equal("BEN", screen.txtFirstname.Text)
+    End Sub
+
+    <Fact>
+    Sub Edit_keeps_the_entry_date_and_the_diseases_of_a_select_all_patient()
+        Dim screen = OpenPatients()
+        screen.dtpEntry.Value = Today.AddDays(-10)
+        screen.clbDisease.SetItemChecked(0, True)
+        screen.clbDisease.SelectedIndex = 0
+        Save(screen, "ANNA")
+        screen.Dtfrom.Value = Today.AddDays(-30)
+        screen.cmdSearch.PerformClick()
+        ClickCell(screen.gridPatient, 0)
+        Assert.Equal(screen.clbDisease.Items.Count, screen.clbDisease.CheckedItems.Count)
+        screen.txtFirstname.Text = "ANNE"
+        screen.cmdEdit.PerformClick()
+        Assert.Equal(Today.AddDays(-10), CDate(Query("select patient_entrydate from PATIENT_DETAILS").Single()))
+        Assert.Equal(screen.clbDisease.Items.Count, Query("select diseaseid from patient_diseases").Count)
+    End Sub
+
+    <Fact>
     Sub Select_all_checks_every_disease()
         Dim screen = OpenPatients()
         screen.clbDisease.SelectedIndex = -1
@@ -117,6 +158,9 @@ Public Class PatientTests
         Assert.Equal({"BEN SMITH"}, screen.gridResult.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
         screen.txtSePatient.Text = "0501"
         Assert.Equal({"ANNA SMITH"}, screen.gridResult.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        screen.txtSePatient.Text = "P2"
+        Assert.Equal({"BEN SMITH"}, screen.gridResult.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        screen.txtSePatient.Text = "0501"
         ClickCell(screen.gridResult, 0)
         screen.cmdSearch.PerformClick()
         Assert.Equal(1, screen.gridPatient.Rows.Count)
@@ -126,16 +170,27 @@ Public Class PatientTests
     Sub The_list_one_patient_and_the_graphs_print()
         Dim screen = OpenPatients()
         Save(screen, "ANNA")
+        Save(screen, "BEN")
         screen.cmdSearch.PerformClick()
         screen.cmdPriList.PerformClick()
         Application.DoEvents()
         Dim report = Application.OpenForms.OfType(Of frmReport)().Single()
         Assert.Contains("Report: crptPatFileStateName.rpt", report.rptViewer.ReportText)
-        ClickCell(screen.gridPatient, 0)
+        screen.cmbGroupBy.SelectedIndex = 1
+        screen.cmdPriList.PerformClick()
+        Application.DoEvents()
+        report = Application.OpenForms.OfType(Of frmReport)().Single()
+        Assert.Contains("Report: CRT_PATIENTS_DOCTOR.rpt", report.rptViewer.ReportText)
+        ClickCell(screen.gridPatient, RowOf(screen, "ANNA"))
         screen.cmdPriPatient.PerformClick()
         Application.DoEvents()
         Dim patient = Application.OpenForms.OfType(Of frmphotoreport)().Single()
         Assert.Contains("Selection formula: {PATIENT_DETAILS.patientId}=1", patient.CrystalReportViewer1.ReportText)
+        ClickCell(screen.gridPatient, RowOf(screen, "BEN"))
+        screen.cmdPriPatient.PerformClick()
+        Application.DoEvents()
+        patient = Application.OpenForms.OfType(Of frmphotoreport)().Single()
+        Assert.Contains("Selection formula: {PATIENT_DETAILS.patientId}=2", patient.CrystalReportViewer1.ReportText)
         screen.Cmbgraph.SelectedIndex = 5
         screen.cmdgr.PerformClick()
         Application.DoEvents()

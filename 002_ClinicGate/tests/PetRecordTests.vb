@@ -130,6 +130,28 @@ Public Class PetRecordTests
     End Sub
 
     <Fact>
+    Sub A_quote_refused_in_the_closed_vaccine_panel_does_not_block_a_save()
+        Dim screen = Open(Of frmPetVaccination)(StartWithPatients().mnuPatientVaccination)
+        MoSch.Access_Vaccination = True
+        MoSch.Access_Animal_Vaccination = True
+        Try
+            ClickOn(screen.PicAddNew)
+            screen.nCurr.Text = "O'NEIL"
+            screen.cmdAdd.PerformClick()
+            Assert.Contains("You Are Not Allowed To Use The Letter <'>", Messages)
+            ClickOn(screen.Label28)
+            PickPatient(screen.txtPatient, screen.gridResult, "SMI")
+            screen.CmbVaccination.SelectedIndex = 1
+            screen.cmdSave.PerformClick()
+            Assert.DoesNotContain("The character ' is not allowed here.", Messages)
+            Assert.Single(Query("select Pet_File_Id from Pet_Vaccination_File"))
+        Finally
+            MoSch.Access_Vaccination = False
+            MoSch.Access_Animal_Vaccination = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub Add_new_in_the_doctor_list_opens_the_doctors_screen()
         Dim screen = Open(Of frmPetLabTes)(StartWithPatients().mnuPatientLab)
         screen.cmbDoctor.SelectedIndex = 1

@@ -13,7 +13,7 @@ Module Program
     Public FileToPick As String = ""
     Private WithEvents answerer As New Timer With {.Interval = 30}
 
-    ''' <summary>Closes what is open, deletes the database and starts Main as the program does.</summary>
+    ''' <summary>Closes what is open, deletes the database and starts the program and Main as the program does.</summary>
     Function Start() As Main
         ' A program's folder ends in a separator, which the test host's folder lacks.
         If Not appPath.EndsWith(IO.Path.DirectorySeparatorChar) Then appPath &= IO.Path.DirectorySeparatorChar
@@ -29,6 +29,7 @@ Module Program
         Messages.Clear()
         answers.Clear()
         answerer.Start()
+        Assert.True(StartUp())
         Dim main As Main = Global.ClinicGate.My.MyProject.Forms.Main
         main.Show()
         Application.DoEvents()
@@ -50,6 +51,8 @@ Module Program
     End Sub
 
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        ' A dialog shown again is answered again.
+        answered.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Assembly Is GetType(Form).Assembly AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.Visible AndAlso Not answered.Contains(f) Then
                 ' A file dialog takes the file name typed into it, or the one the test set, on a real Enter key.

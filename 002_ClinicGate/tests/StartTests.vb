@@ -13,14 +13,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Sub AvailableDoc_leaves_out_a_doctor_whose_day_off_is_today()
+    Sub The_start_ends_with_its_message_when_nobody_is_on_duty()
         Start()
         Dim today As Integer = (Now.DayOfWeek + 1) Mod 7
         State()
-        cmd.CommandText = "update EMPLOYEES set emp_dayoff='" & today & "' where empId=1"
+        cmd.CommandText = "update EMPLOYEES set emp_dayoff='" & today & "'"
         cmd.ExecuteNonQuery()
         Doctors_Ava.allEmp = ""
-        Doctors_Ava.AvailableDoc()
+        Assert.False(StartUp())
         Application.DoEvents()
         Assert.Equal("", Doctors_Ava.allEmp)
         Assert.Contains("All Staff is day off today, Application will exit now!", Messages)
