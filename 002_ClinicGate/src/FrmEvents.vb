@@ -90,7 +90,7 @@ Public Class FrmEvents
         ' OLE DB binds ? by position, so the name must be added before the notes, matching their
         ' order in this text.
         Sql = "insert into events(ev_name,ev_alarm_date ,ev_alarm_time,ev_alarm_option,ev_notes,empid)" & _
-                    "values(?,'" & DtPicker.Value.ToShortDateString & "','" & Format(DtPTime.Value, LocalFormat) & "'," & alarm_option & ",?," & EmpId & ")"
+                    "values(?,'" & DtPicker.Value.ToShortDateString & "','" & DtPTime.Value.ToShortTimeString & "'," & alarm_option & ",?," & EmpId & ")"
         cmd.CommandText = Sql
         cmd.Parameters.AddWithValue("?", TxtName.Text)
         cmd.Parameters.AddWithValue("?", TxtNotes.Text)
@@ -139,17 +139,19 @@ Public Class FrmEvents
         Try
             With gridevent
                 Dim RowIndex As Int16 = .CurrentCell.RowIndex
-                ev_id = .Rows(RowIndex).Cells.Item(0).Value.ToString()
-                TxtName.Text = .Rows(RowIndex).Cells.Item(1).Value.ToString()
-                TxtNotes.Text = .Rows(RowIndex).Cells.Item(5).Value.ToString()
-                DtPicker.Value = .Rows(RowIndex).Cells.Item(2).Value
+                ' The picked row's data is kept, since the grid is filled again after each line.
+                Dim Picked As DataRowView = .Rows(RowIndex).DataBoundItem
+                ev_id = Picked(0).ToString()
+                TxtName.Text = Picked(1).ToString()
+                TxtNotes.Text = Picked(5).ToString()
+                DtPicker.Value = Picked(2)
 
                 DtPTime.Format = DateTimePickerFormat.Custom
                 DtPTime.CustomFormat = "hh:mm tt"
-                DtPTime.Value = .Rows(RowIndex).Cells.Item(3).Value
+                DtPTime.Value = Picked(3)
                 DtPTime.Format = DateTimePickerFormat.Time
                 ' A stored value outside 1 to 5 leaves the radio buttons as they were.
-                alarm_option = .Rows(RowIndex).Cells.Item(4).Value.ToString()
+                alarm_option = Picked(4).ToString()
                 If alarm_option = 1 Then
                     RDDaily.Checked = True
                 ElseIf alarm_option = 2 Then

@@ -21,7 +21,7 @@ Public Class HospitalTests
     End Function
 
     <Fact>
-    Sub Departments_floors_wards_and_rooms_are_added_and_cascade()
+    Sub Departments_floors_wards_and_rooms_are_added_and_cascade_and_departments_reach_charges()
         Dim screen = Build()
         Assert.Equal({"F1|W1|52|R1"}, Query("select Floor_Name || '|' || Ward_Name || '|' || DepartmentId || '|' || Room_Name from Floors, Wards, Rooms where Wards.Floor_Id=Floors.Floor_Id and Rooms.Ward_Id=Wards.Ward_Id").Cast(Of String))
         Assert.True(Pick(screen.CmbRoom, "R1") > 0)
@@ -32,6 +32,12 @@ Public Class HospitalTests
         Pick(screen.CmbDepartment, "GENERAL MEDICINE")
         Assert.True(Pick(screen.CmbFloor, "F1") > 0)
         Assert.Equal({"W1"}, Names(screen.CmbWard).Skip(1))
+        screen.CmbDepartment.SelectedIndex = 0
+        ClickOn(screen.PicAdDep)
+        screen.TxtDepartment.Text = "CARDIOLOGY"
+        screen.CmdSaveDepartment.PerformClick()
+        Dim charges = Open(Of frmTreatment)(Application.OpenForms.OfType(Of Main)().Single().mnuCharges)
+        Assert.Contains("CARDIOLOGY", Names(charges.ClbDepartment))
     End Sub
 
     <Fact>

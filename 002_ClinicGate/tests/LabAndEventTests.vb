@@ -68,6 +68,31 @@ Public Class LabAndEventTests
     End Sub
 
     <Fact>
+    Sub An_events_time_is_saved_edited_and_shown_when_picked()
+        Dim screen = Open(Of FrmEvents)(Start().mnuEvents)
+        MoSch.Access_Events = True
+        Try
+            For Each time In {"09:15", "16:40"}
+                screen.TxtName.Text = "AT " & time
+                screen.TxtNotes.Text = "ROOM 2"
+                screen.DtPTime.Value = Today.Add(TimeSpan.Parse(time))
+                screen.CmdSave.PerformClick()
+            Next
+            Dim row = screen.gridevent.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = "AT 16:40")
+            Assert.Equal(Today.Add(TimeSpan.Parse("16:40")).ToShortTimeString, row.Cells(3).FormattedValue)
+            ClickCell(screen.gridevent, row.Index)
+            Assert.Equal(New TimeSpan(16, 40, 0), screen.DtPTime.Value.TimeOfDay)
+            screen.DtPTime.Value = Today.AddHours(11.75)
+            screen.CmdEdit.PerformClick()
+            row = screen.gridevent.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = "AT 16:40")
+            ClickCell(screen.gridevent, row.Index)
+            Assert.Equal(New TimeSpan(11, 45, 0), screen.DtPTime.Value.TimeOfDay)
+        Finally
+            MoSch.Access_Events = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub The_days_events_are_saved_filtered_edited_deleted_and_printed()
         Dim screen = Open(Of FrmEvents)(Start().mnuEvents)
         MoSch.Access_Events = True

@@ -72,6 +72,18 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Sub A_picked_employee_keeps_its_own_break_on_edit()
+        Dim screen = OpenStaff()
+        Save(screen, "MARY")
+        Dim rows = screen.gridDoctorStuff.Rows.Cast(Of DataGridViewRow).ToList()
+        ClickCell(screen.gridDoctorStuff, rows.Single(Function(r) CStr(r.Cells(7).Value) = "MARY").Index)
+        ClickCell(screen.gridDoctorStuff, rows.Single(Function(r) CStr(r.Cells(7).Value) = "JOHN").Index)
+        Assert.Equal("13:00", screen.CmbFrom.Text)
+        screen.cmdEdit.PerformClick()
+        Assert.Equal({"13:00|14:00"}, Query("select emp_Break_from || '|' || emp_Break_to from EMPLOYEES where empId=1").Cast(Of String))
+    End Sub
+
+    <Fact>
     Sub The_list_is_searched_cleared_and_printed()
         Dim screen = OpenStaff()
         Save(screen, "MARY")
