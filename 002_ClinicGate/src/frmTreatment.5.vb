@@ -39,7 +39,6 @@ Partial Public Class frmTreatment
         LoadCombo(cmbSeSpeciality, "DEPARTMENTS", specialties, "-Select-")
         cmbse.SelectedIndex = 0
         cmbSeCharge.SelectedIndex = 0
-        clearMe()
         State()
         cmd.CommandText = "select * from setup"
         Dr = cmd.ExecuteReader
@@ -50,18 +49,19 @@ Partial Public Class frmTreatment
         End If
         Dr.Close()
         Txtcode.Enabled = (setup_menu_file_no = FileNoType.FileNoManual)
-        Txtcode.Text = Gfn_GenerateFileNo("Treatments", "Code", setup_menu_file_no, setup_menu_file_prefix)
+        clearMe()
     End Sub
 
     ''' <summary>
-    ''' Empties the entry for a new charge: a named service, no links, no insurer or company
-    ''' price; Save on, Edit and Delete off.
+    ''' Empties the entry for a new charge: the next code, a named service, no links, no insurer or
+    ''' company price; Save on, Edit and Delete off.
     ''' </summary>
     Private Sub clearMe()
         treatmentID = 0
         cmbCharge.SelectedIndex = 0
         txtTreatment.Text = ""
         txtPrice.Text = ""
+        Txtcode.Text = Gfn_GenerateFileNo("Treatments", "Code", setup_menu_file_no, setup_menu_file_prefix)
         For Each combo As ComboBox In New ComboBox() {cmbLab, cmbVaccination, CmbProduct, cmbIns, cmbGroups}
             If combo.Items.Count > 0 Then combo.SelectedIndex = 0
         Next
@@ -142,43 +142,52 @@ Partial Public Class frmTreatment
         If e.RowIndex < 0 Then Exit Sub
         ' The values are kept before clearMe lists the grid again.
         Dim row As DataRow = CType(gridTreatment.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
-        Dim text = Function(name As String) IIf(IsDBNull(row(name)), "", row(name)).ToString()
-        Dim check = Sub(list As CheckedListBox, ids As String)
-                        For i As Integer = 0 To list.Items.Count - 1
-                            list.SetItemChecked(i, ids.Split(","c).Contains(CStr(GetItemData(list, i))))
-                        Next
-                    End Sub
+        Dim id As String
         clearMe()
-        treatmentID = Val(text("treatId"))
-        cmbCharge.SelectedIndex = Val(text("Charge_Id"))
-        txtTreatment.Text = text("treat_name")
-        SelectCombo(cmbLab, Val(text("Lab_Id")))
-        SelectCombo(cmbVaccination, Val(text("Vaccination_Id")))
-        SelectCombo(CmbProduct, Val(text("Product_Id")))
-        txtPrice.Text = text("treat_price")
-        Txtcode.Text = text("Code")
-        check(ClbDepartment, text("T_D_Id"))
-        check(clbSpiciality, text("T_S_Id"))
-        cbInsPrice.Checked = text("Insurances") <> ""
-        check(ClbIns, text("Insurances"))
-        If Val(text("insPercent")) <> 0 Then
+        treatmentID = Val(row("treatId").ToString)
+        cmbCharge.SelectedIndex = Val(row("Charge_Id").ToString)
+        txtTreatment.Text = row("treat_name").ToString
+        SelectCombo(cmbLab, Val(row("Lab_Id").ToString))
+        SelectCombo(cmbVaccination, Val(row("Vaccination_Id").ToString))
+        SelectCombo(CmbProduct, Val(row("Product_Id").ToString))
+        txtPrice.Text = row("treat_price").ToString
+        Txtcode.Text = row("Code").ToString
+        For Each id In row("T_D_Id").ToString.Split(",")
+            If id <> "" Then CheckItem(ClbDepartment, True, Val(id))
+        Next
+        ' The specialties listed are those of the ticked departments, as when the user ticks them.
+        ClbDepartment_SelectedIndexChanged(ClbDepartment, EventArgs.Empty)
+        For Each id In row("T_S_Id").ToString.Split(",")
+            If id <> "" Then CheckItem(clbSpiciality, True, Val(id))
+        Next
+        cbInsPrice.Checked = row("Insurances").ToString <> ""
+        For Each id In row("Insurances").ToString.Split(",")
+            If id <> "" Then CheckItem(ClbIns, True, Val(id))
+        Next
+        ' Edit reads the insurer and the company from cmbIns and cmbGroups: the first of each is
+        ' chosen before the prices are loaded, since choosing applies their defaults.
+        SelectCombo(cmbIns, Val(row("Insurances").ToString))
+        If Val(row("insPercent").ToString) <> 0 Then
             rbInsPercent.Checked = True
-            txtInsPercent.Text = text("insPercent")
-        ElseIf text("insPrice") <> "" Then
+            txtInsPercent.Text = row("insPercent").ToString
+        ElseIf row("insPrice").ToString <> "" Then
             rbInsPrice.Checked = True
-            txtInsPrice.Text = text("insPrice")
+            txtInsPrice.Text = row("insPrice").ToString
         End If
-        cbInsAll.Checked = Val(text("insAll")) = 1
-        cbGroups.Checked = text("Companies") <> ""
-        check(ClbCompany, text("Companies"))
-        If Val(text("groupPercent")) <> 0 Then
+        cbInsAll.Checked = Val(row("insAll").ToString) = 1
+        cbGroups.Checked = row("Companies").ToString <> ""
+        For Each id In row("Companies").ToString.Split(",")
+            If id <> "" Then CheckItem(ClbCompany, True, Val(id))
+        Next
+        SelectCombo(cmbGroups, Val(row("Companies").ToString))
+        If Val(row("groupPercent").ToString) <> 0 Then
             rbGroPercent.Checked = True
-            txtGroPercent.Text = text("groupPercent")
-        ElseIf text("gropPrice") <> "" Then
+            txtGroPercent.Text = row("groupPercent").ToString
+        ElseIf row("gropPrice").ToString <> "" Then
             rbGroPrice.Checked = True
-            txtGroPrice.Text = text("gropPrice")
+            txtGroPrice.Text = row("gropPrice").ToString
         End If
-        cbGroupsAll.Checked = Val(text("groupAll")) = 1
+        cbGroupsAll.Checked = Val(row("groupAll").ToString) = 1
         cmdSave.Enabled = False
         cmdEdit.Enabled = True
         cmdDelete.Enabled = True

@@ -118,6 +118,67 @@ Public Class ChargeTests
     End Sub
 
     <Fact>
+    Sub A_charge_with_an_insurer_and_a_company_is_edited()
+        Dim screen = OpenCharges()
+        MoSch.Access_Treatments = True
+        Try
+            Fill(screen)
+            screen.cbInsPrice.Checked = True
+            screen.ClbIns.SetItemChecked(0, True)
+            screen.rbInsPercent.Checked = True
+            screen.txtInsPercent.Text = "20"
+            screen.cbGroups.Checked = True
+            screen.ClbCompany.SetItemChecked(0, True)
+            screen.rbGroPrice.Checked = True
+            screen.txtGroPrice.Text = "50"
+            Answer(DialogResult.No)
+            screen.cmdSave.PerformClick()
+            ClickCell(screen.gridTreatment, 0)
+            screen.txtPrice.Text = "120"
+            screen.cmdEdit.PerformClick()
+            Assert.Contains("Your data Edited successfully !!!", Messages)
+            Assert.Equal({"120|20|50"}, Query("select cast(treat_price as integer) || '|' || insPercent || '|' || cast(gropPrice as integer) from Treatments").Cast(Of String))
+        Finally
+            MoSch.Access_Treatments = False
+        End Try
+    End Sub
+
+    <Fact>
+    Sub A_picked_charge_keeps_its_specialties_after_another_department_filter()
+        Dim main = Start()
+        State()
+        For Each sql In {"insert into DoctorDepartments(ID,Department,SType) values(53,'Surgery',1)", "insert into DEPARTMENTS(deptId,dept_name,SType,DocDept_ID) values(2,'Orthopedics',1,53)",
+                         "insert into DEPARTMENTS(deptId,dept_name,SType,DocDept_ID) values(3,'Family Medicine',1,52)"}
+            cmd.CommandText = sql
+            cmd.ExecuteNonQuery()
+        Next
+        Dim screen = Open(Of frmTreatment)(main.mnuCharges)
+        MoSch.Access_Treatments = True
+        Try
+            screen.txtTreatment.Text = "CONSULTATION"
+            screen.txtPrice.Text = "100"
+            screen.ClbDepartment.SetItemChecked(0, True)
+            screen.clbSpiciality.SetItemChecked(Array.IndexOf(Names(screen.clbSpiciality), "Family Medicine"), True)
+            screen.clbSpiciality.SetItemChecked(Array.IndexOf(Names(screen.clbSpiciality), "General Practice"), True)
+            Answer(DialogResult.No)
+            screen.cmdSave.PerformClick()
+            screen.ClbDepartment.SetItemChecked(1, True)
+            screen.ClbDepartment.SelectedIndex = 1
+            Assert.Equal({"Orthopedics"}, Names(screen.clbSpiciality))
+            ClickCell(screen.gridTreatment, 0)
+            Assert.Equal(2, screen.clbSpiciality.CheckedItems.Count)
+            screen.cmdEdit.PerformClick()
+            Assert.Equal({1L, 3L}, Query("select Spec_Id from Treate_Spec order by Spec_Id").Cast(Of Long))
+            ClickCell(screen.gridTreatment, 0)
+            Assert.Equal("C1", screen.Txtcode.Text)
+            screen.cmdClear.PerformClick()
+            Assert.Equal("C2", screen.Txtcode.Text)
+        Finally
+            MoSch.Access_Treatments = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub Check_all_and_the_price_boxes_follow_their_choices()
         Dim screen = OpenCharges()
         ClickOn(screen.Label7)
