@@ -253,6 +253,8 @@ Public Class frmLabTest
         nCurr.Text = ""
         Panel2.Visible = False
         If MsgBox(msgDeleteCo, MsgBoxStyle.OkCancel, Clinic) = MsgBoxResult.Ok Then
+            ' The type is kept for its tests, since the list is loaded again before they go.
+            Dim TypeId As Double = GetItemData(CmbPetType, -1)
             Sql = "Delete * from LabTest_Type where Type_Id = " _
         & GetItemData(CmbPetType, -1)
             cmd.CommandText = Sql
@@ -260,7 +262,7 @@ Public Class frmLabTest
             CmbPetType.Items.Clear()
             LoadCombo(CmbPetType, "LabTest_Type", "select Type_Id as code,LabTest_Type as name from LabTest_Type order by LabTest_Type", "-Select-", 0)
             State()
-            Sql = "delete from LabTest where id=" & GetItemData(CmbPetType, -1)
+            Sql = "delete from LabTest where Type_Id=" & TypeId
             cmd.CommandText = Sql
             cmd.ExecuteNonQuery()
             cmdSave.Enabled = True

@@ -183,7 +183,7 @@ Public Class frmnewPatPhoto
         ' No separator follows Image. Folder paths below are PICPath, the doctor id, an apostrophe
         ' and separator, then cmbPatient.Text, so doctor 7 and patient Ann Lee give
         ' ...\DataBase\Image7'\Ann Lee.
-        PICPath = appPath.Replace("HOSPITAL08.mdb", "Image")
+        PICPath = DataPath.Replace("HOSPITAL08.mdb", "Image")
 
         '-Add doctor to combo
         LoadComboAdd(Me.cmbdoctor, "EMPLOYEES", "select empId as code,emp_firstname+' '+emp_lastname as name from EMPLOYEES where emp_designation<>2 And empId In (" & Doctors_Ava.allEmp & ")   order by emp_firstname", "-Select-", "-Add New-", 0)
@@ -1000,6 +1000,8 @@ Public Class frmnewPatPhoto
 
     Private Sub txtPatient_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPatient.TextChanged
         PASESR()
+        ' Save, Edit, Delete and View find the patient's folder through cmbPatient.
+        LoadCombo(cmbPatient, "PATIENT_DETAILS", "select patientId as code,patient_firstname+' '+patient_lastname as name from PATIENT_DETAILS where patientId=" & patientid, "-Select-", patientid)
     End Sub
 
     Private Sub PASESR()

@@ -42,9 +42,14 @@ Public Class LabAndEventTests
             screen.cmdDelete.PerformClick()
             Assert.Empty(Query("select LabTest from LabTest"))
             screen.CmbPetType.SelectedIndex = 1
+            screen.txtDisease.Text = "HB"
+            screen.cmdSave.PerformClick()
+            Assert.Single(Query("select LabTest from LabTest"))
+            screen.CmbPetType.SelectedIndex = 1
             Answer(DialogResult.OK)
             ClickOn(screen.PicDelete)
             Assert.Empty(Query("select LabTest_Type from LabTest_Type"))
+            Assert.Empty(Query("select LabTest from LabTest"))
         Finally
             MoSch.Access_LabTest = False
         End Try

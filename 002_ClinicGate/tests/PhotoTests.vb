@@ -4,12 +4,27 @@ Public Class PhotoTests
     Private Shared Function OpenPhotos() As frmnewPatPhoto
         Dim main = Start()
         State()
-        cmd.CommandText = "insert into PATIENT_DETAILS(patient_regno,patient_firstname,patient_lastname,patient_mobile,patient_doctor) values('P1','ANNA','SMITH','0501',1)"
-        cmd.ExecuteNonQuery()
-        Dim folder = IO.Path.Combine(appPath, "1'")
-        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        For Each sql In {"insert into PATIENT_DETAILS(patient_regno,patient_firstname,patient_lastname,patient_mobile,patient_doctor) values('P1','ANNA','SMITH','0501',1)",
+                         "insert into PATIENT_DETAILS(patient_regno,patient_firstname,patient_lastname,patient_mobile,patient_doctor) values('P2','BEN','JONES','0777',1)"}
+            cmd.CommandText = sql
+            cmd.ExecuteNonQuery()
+        Next
+        If IO.Directory.Exists(FolderOf("")) Then IO.Directory.Delete(FolderOf(""), True)
         Return Open(Of frmnewPatPhoto)(main.mnuPhotos)
     End Function
+
+    ''' <summary>The folder of doctor 1's photos of a patient, in the database folder.</summary>
+    Private Shared Function FolderOf(ByVal patient As String) As String
+        Return IO.Path.Combine(appPath, "Database", "Image1'", patient)
+    End Function
+
+    ''' <summary>Picks a patient in the entry lookup and doctor John Doe, and saves.</summary>
+    Private Shared Sub SaveFor(ByVal screen As frmnewPatPhoto, ByVal lookup As String)
+        screen.txtPatient.Text = lookup
+        ClickCell(screen.gridResult, 0)
+        screen.cmbdoctor.SelectedIndex = 2
+        screen.cmdSave.PerformClick()
+    End Sub
 
     <Fact>
     Sub A_photo_record_needs_the_xray_module_and_a_patient()
@@ -39,7 +54,7 @@ Public Class PhotoTests
             screen.txtNotes.Text = "CHEST X-RAY"
             screen.cmdSave.PerformClick()
             Assert.Equal({"1|1|CHEST X-RAY"}, Query("select patientId || '|' || doctorid || '|' || Notes from Rxphotos").Cast(Of String))
-            Assert.True(IO.Directory.Exists(IO.Path.Combine(appPath, "1'")))
+            Assert.True(IO.Directory.Exists(FolderOf("ANNA SMITH")))
             screen.Button2.PerformClick()
             Assert.Equal(1, screen.gridPatPhoto.Rows.Count)
             ClickCell(screen.gridPatPhoto, 0)
@@ -53,7 +68,7 @@ Public Class PhotoTests
             Assert.Contains("Cannot found Images Path.", Messages)
             screen.cmdDelete.PerformClick()
             Assert.Empty(Query("select rxid from Rxphotos"))
-            Assert.False(IO.Directory.Exists(IO.Path.Combine(appPath, "1'")))
+            Assert.False(IO.Directory.Exists(FolderOf("ANNA SMITH")))
         Finally
             MoSch.Access_XRay = False
         End Try
@@ -67,11 +82,33 @@ Public Class PhotoTests
             FileToPick = IO.Path.Combine(appPath, "Images", "null.jpg")
             screen.cmdimport.PerformClick()
             Assert.Equal(1, screen.lvImgs.Items.Count)
-            screen.txtPatient.Text = "SMI"
-            ClickCell(screen.gridResult, 0)
-            screen.cmbdoctor.SelectedIndex = 2
-            screen.cmdSave.PerformClick()
-            Assert.True(IO.File.Exists(IO.Path.Combine(appPath, "1'", "null.jpg")))
+            SaveFor(screen, "SMI")
+            Assert.True(IO.File.Exists(IO.Path.Combine(FolderOf("ANNA SMITH"), "null.jpg")))
+            Assert.Single(Query("select rxid from Rxphotos"))
+        Finally
+            MoSch.Access_XRay = False
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Each_patient_has_a_folder_and_one_record_a_doctor()
+        Dim screen = OpenPhotos()
+        MoSch.Access_XRay = True
+        Try
+            FileToPick = IO.Path.Combine(appPath, "Images", "null.jpg")
+            screen.cmdimport.PerformClick()
+            SaveFor(screen, "SMI")
+            SaveFor(screen, "JON")
+            Assert.True(IO.Directory.Exists(FolderOf("BEN JONES")))
+            SaveFor(screen, "SMI")
+            Assert.Contains("The Patient already exists", Messages)
+            Assert.Equal(2, Query("select rxid from Rxphotos").Count)
+            screen.cmdClear.PerformClick()
+            screen.Button2.PerformClick()
+            ClickCell(screen.gridPatPhoto, screen.gridPatPhoto.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = "BEN JONES").Index)
+            screen.cmdDelete.PerformClick()
+            Assert.False(IO.Directory.Exists(FolderOf("BEN JONES")))
+            Assert.True(IO.File.Exists(IO.Path.Combine(FolderOf("ANNA SMITH"), "null.jpg")))
             Assert.Single(Query("select rxid from Rxphotos"))
         Finally
             MoSch.Access_XRay = False
