@@ -12,4 +12,17 @@ Public Class ClaimTests
         Assert.Equal(8, controls.OfType(Of Button)().Count())
         Assert.True(screen.Width > 300)
     End Sub
+
+    <Fact>
+    Sub Next_shows_the_second_page_and_Previous_the_first()
+        Dim screen = Open(Of frmInsuraceClaim)(Start().mnuClaim)
+        Assert.True(screen.Panel1.Visible)
+        Assert.False(screen.Panel2.Visible)
+        screen.CmdNext.PerformClick()
+        Assert.False(screen.Panel1.Visible)
+        Assert.True(screen.Panel2.Visible)
+        screen.Button1.PerformClick()
+        Assert.True(screen.Panel1.Visible)
+        Assert.False(screen.Panel2.Visible)
+    End Sub
 End Class
