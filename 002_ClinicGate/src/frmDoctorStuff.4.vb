@@ -97,6 +97,7 @@ Partial Public Class frmDoctorStuff
 
                 frmPetLabTes.cmbSeDoctor.Items.Clear()
                 LoadCombo(frmPetLabTes.cmbSeDoctor, "EMPLOYEES", "select empId as code,emp_firstname+' '+emp_lastname as name from EMPLOYEES where emp_designation<>2 And empId In (" & Doctors_Ava.allEmp & ")" & " order by emp_firstname", "-Select-", 0)
+                frmOpen = False
 
             ElseIf Frm_Enum = FormName.newpatphoto Then
                 frmnewPatPhoto.WindowState = FormWindowState.Normal

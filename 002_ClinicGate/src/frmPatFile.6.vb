@@ -202,6 +202,9 @@ Partial Public Class frmPatFile
             With gridResult
                 .ReadOnly = True
                 I = .CurrentCell.RowIndex
+                ' A lookup pick chooses the patient for Search only, so the form is emptied first
+                ' and Edit and Delete stay off until a patient is picked in the grid.
+                clearME()
                 ' Cell 0 is the hidden patientId column. PASESR changes patientId only when the
                 ' search box is blank, so the value set here survives the text change below.
                 patientId = .Rows(I).Cells(0).Value.ToString

@@ -204,7 +204,7 @@ Public Module JetSql
         For Each m As Match In Pieces.Matches(sql)
             If m.Groups(1).Success Then
                 Dim literal As Object = ToValue(m.Value.Substring(1, m.Value.Length - 2))
-                out.Append(If(TypeOf literal Is String AndAlso CStr(literal).Length = 19 AndAlso CStr(literal) <> m.Value.Substring(1, m.Value.Length - 2), "'" & CStr(literal) & "'", m.Value))
+                out.Append(If(TypeOf literal Is String AndAlso CStr(literal) <> m.Value.Substring(1, m.Value.Length - 2), "'" & CStr(literal) & "'", m.Value))
                 Continue For
             End If
             Dim s As String = m.Value
@@ -240,7 +240,8 @@ Public Module JetSql
     End Function
 
     ''' <summary>Dates are kept as sortable text; a text in the program's short date format is a
-    ''' date for Jet's date columns, so it is kept the same way.</summary>
+    ''' date for Jet's date columns, so it is kept the same way, and one in its short time format
+    ''' is kept as a 24-hour HH:mm time.</summary>
     Public Function ToValue(ByVal value As Object) As Object
         If TypeOf value Is Date Then Return CDate(value).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
         If TypeOf value Is Boolean Then Return If(CBool(value), 1, 0)
@@ -249,6 +250,9 @@ Public Module JetSql
             Dim pattern As String = CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
             If Date.TryParseExact(CStr(value), {pattern, pattern & " HH:mm:ss", pattern & " H:mm:ss", pattern & " h:mm:ss tt"}, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then
                 Return ToValue(d)
+            End If
+            If Date.TryParseExact(CStr(value), CultureInfo.CurrentCulture.DateTimeFormat.ShortTimePattern, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then
+                Return d.ToString("HH:mm", CultureInfo.InvariantCulture)
             End If
         End If
         Return value

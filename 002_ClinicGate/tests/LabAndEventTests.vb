@@ -73,9 +73,11 @@ Public Class LabAndEventTests
     End Sub
 
     <Fact>
-    Sub An_events_time_is_saved_edited_and_shown_when_picked()
+    Sub An_events_time_is_saved_edited_and_shown_when_picked_on_a_12_hour_clock()
         Dim screen = Open(Of FrmEvents)(Start().mnuEvents)
         MoSch.Access_Events = True
+        Dim culture = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("en-US")
         Try
             For Each time In {"09:15", "16:40"}
                 screen.TxtName.Text = "AT " & time
@@ -93,6 +95,7 @@ Public Class LabAndEventTests
             ClickCell(screen.gridevent, row.Index)
             Assert.Equal(New TimeSpan(11, 45, 0), screen.DtPTime.Value.TimeOfDay)
         Finally
+            Globalization.CultureInfo.CurrentCulture = culture
             MoSch.Access_Events = False
         End Try
     End Sub

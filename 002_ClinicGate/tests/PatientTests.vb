@@ -109,6 +109,10 @@ Public Class PatientTests
         screen.cmbpn.SelectedIndex = 0
         screen.txtSePatient.Text = "BEN"
         ClickCell(screen.gridResult, 0)
+        Assert.False(screen.cmdDelete.Enabled)
+        Answer(DialogResult.Yes)
+        screen.cmdDelete.PerformClick()
+        Assert.Equal(2, Query("select patientId from PATIENT_DETAILS").Count)
         screen.cmdSearch.PerformClick()
         ClickCell(screen.gridPatient, 0)
         Assert.Equal("BEN", screen.txtFirstname.Text)

@@ -152,13 +152,19 @@ Public Class PetRecordTests
     End Sub
 
     <Fact>
-    Sub Add_new_in_the_doctor_list_opens_the_doctors_screen()
-        Dim screen = Open(Of frmPetLabTes)(StartWithPatients().mnuPatientLab)
+    Sub Add_new_in_the_doctor_list_opens_the_doctors_screen_and_print_works_after_it()
+        Dim main = StartWithPatients()
+        Dim screen = Open(Of frmPetLabTes)(main.mnuPatientLab)
         screen.cmbDoctor.SelectedIndex = 1
         Application.DoEvents()
         Dim staff = Application.OpenForms.OfType(Of frmDoctorStuff)().Single()
         Assert.Same(screen.MdiParent, staff.MdiParent)
         staff.Close()
         Assert.Equal({"Select", "-Add New-", "JOHN DOE"}, Names(screen.cmbDoctor))
+        Open(Of frmPatFile)(main.mnuPatients).Close()
+        screen.CmbseTestType.SelectedIndex = 1
+        screen.cmdPrint.PerformClick()
+        Application.DoEvents()
+        Assert.Contains("Report: Crpt_Animal_LabTest.rpt", Application.OpenForms.OfType(Of frmReport)().Single().rptViewer.ReportText)
     End Sub
 End Class
