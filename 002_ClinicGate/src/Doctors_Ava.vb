@@ -55,9 +55,9 @@ Module Doctors_Ava
                     End If
                 Loop
                 ' This drops the leading comma, turning ",3,8" into "3,8". When nobody is
-                ' available the string is empty and Substring throws, so the exit happens in the
-                ' Catch below.
-                allEmp = allEmpAvalible.Substring(1, allEmpAvalible.Length - 1)
+                ' available the string is empty, so allEmp becomes empty and the exit happens
+                ' just below.
+                allEmp = If(allEmpAvalible = "", "", allEmpAvalible.Substring(1, allEmpAvalible.Length - 1))
                 If allEmp = "" Then
                     MsgBox("All Staff is day off today, Application will exit now!", MsgBoxStyle.Information, Clinic)
                     Application.Exit()
@@ -65,10 +65,11 @@ Module Doctors_Ava
             End If
             Dr.Close()
         Catch myex As Exception
-            ' This also runs for any query or read error, and closes the application while allEmp
-            ' is still empty.
+            ' This runs for any query or read error. It reports the error, and closes the
+            ' application while allEmp is still empty.
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            MsgBox(myex.Message, MsgBoxStyle.Critical, Clinic)
             If allEmp = "" Then
-                MsgBox("All Staff is day off today, Application will exit now!", MsgBoxStyle.Information, Clinic)
                 Application.Exit()
             End If
         End Try
