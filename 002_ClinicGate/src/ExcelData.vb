@@ -54,14 +54,15 @@ Public Class ExcelData
 
     Public Function ImportAttendence(ByVal PrmPathExcelFile As String, ByVal DataGrid1 As DataGridView)
 
-        ' Any failure, such as a missing file or sheet, leaves the grid as it was with no message.
+        ' Any failure, such as a missing file or sheet, clears the grid and shows a message.
         Try
             Dim cn As OleDbConnection
             Try
                 cn = New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0; data source='" & PrmPathExcelFile & " '; Extended Properties=Excel 8.0;")
+                cn.Open()
             Catch ex As Exception
 
-                ' Used only when constructing the Jet connection throws.
+                ' Used only when constructing or opening the Jet connection throws.
                 cn = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source='" & PrmPathExcelFile & " ';Extended Properties=Excel 12.0;")
             End Try
 
@@ -76,7 +77,8 @@ Public Class ExcelData
 
             cn.Close()
         Catch ex As Exception
-
+            DataGrid1.DataSource = Nothing
+            MsgBox(ex.Message, , Clinic)
         End Try
     End Function
 
@@ -85,10 +87,11 @@ Public Class ExcelData
         Try
 
             With grid
-                Dim GenNo As Object, Title As Object, FName As Object, LName As Object, Mobile As Object, SexCode As Object, I As Integer
+                Dim GenNo As Object, Title As Object, FName As Object, LName As Object, Mobile As Object, SexCode As Object, I As Integer, Failed As Boolean = False
                 ' ProgressBar1.Minimum is 1, so the bar resets to 1; setting 0 would throw.
                 ProgressBar1.Value = 1
                 For I = 0 To grid.Rows.Count - 1
+                    If .Rows(I).IsNewRow Then GoTo NextRecord
                     ' A file number is requested for every row, including rows skipped below.
                     GenNo = Gfn_GenerateFileNo("patient_details", "patient_regno", FileNoType.FileNoAuto, "ER")
                     ' An empty title defaults to "1" and an empty last name to "-".
@@ -106,8 +109,8 @@ Public Class ExcelData
                     If Title = "Title" Or FName = "Frist Name" Or LName = "Last Name" Or Mobile = "Mobile" Then GoTo NextRecord
                     State()
 
-                    ' A failed insert skips only that row; the loop carries on and still returns
-                    ' True.
+                    ' A failed insert skips only that row; the loop carries on and the function
+                    ' then returns False.
                     Try
                         Dim TitleNo As Long, SexNo As Long
                         ' Title and sex go into the SQL unquoted, so a row is skipped unless both
@@ -116,17 +119,21 @@ Public Class ExcelData
                         Sql = "insert into PATIENT_DETAILS(patient_regno,patient_title,patient_firstname,patient_lastname,patient_sex,patient_mobile,patient_disease,patient_entrydate,patient_doctor)" _
                             & "values ('" & Replace(Convert.ToString(GenNo), "'", "''") & "' , " & "" & TitleNo.ToString(Globalization.CultureInfo.InvariantCulture) & "," _
                             & "'" & Replace(FName, "'", "''") & "'," & "'" & Replace(LName, "'", "''") & "'," & SexNo.ToString(Globalization.CultureInfo.InvariantCulture) & "," & "'" & Replace(Mobile, "'", "''") & "'," _
-                            & "28," & " # " & Now.ToShortDateString & " # ,1)"
+                            & "28," & " # " & Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & " # ,1)"
                         cmd.CommandText = Sql
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        Failed = True
                     End Try
 
 NextRecord:
                 Next
                 grid = Nothing
                 ProgressBar1.Value = 100
+                If Failed Then
+                    MsgBox("Some rows could not be transferred.", , Clinic)
+                    Return False
+                End If
 
             End With
             Return True
