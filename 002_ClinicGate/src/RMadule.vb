@@ -258,7 +258,7 @@ Module RMadule
             ' The last matching row wins. For example, with "Select" and codes 5 and 7 and
             ' intValue 7, d_value becomes 2. With no match, d_value stays 0, which selects the
             ' first item.
-            If Dr("code") = intValue Then
+            If Not IsDBNull(Dr("code")) AndAlso Dr("code") = intValue Then
                 d_value = cmbBox.Items.Count - 1
             End If
             If Not Dr.Read() Then
@@ -328,8 +328,8 @@ Module RMadule
         End If
         Connect(listCmd, listAd, dt, strTable)
         State()
-        cmd.CommandText = strQuery
-        Dr = cmd.ExecuteReader
+        listCmd.CommandText = strQuery
+        Dr = listCmd.ExecuteReader
         cmbBox.Items.Clear()
         If Not Trim(FirstItem) = "" Then
             cmbBox.Items.Add(New MyList(FirstItem, 0))
@@ -420,17 +420,21 @@ Module RMadule
         Sql = "select max(" & strColumn & ") as maxno from " & strTable
         cmd.CommandText = Sql
         Dr = cmd.ExecuteReader
-        Dr.Read()
-        If Dr.HasRows Then
-            ' MAX returns a single NULL row on an empty table. This check gives that table its
-            ' first id, 1.
-            If IsDBNull(Dr("maxno")) Then
-                Return 1
-            Else : Return Dr("maxno") + 1
+        Try
+            Dr.Read()
+            If Dr.HasRows Then
+                ' MAX returns a single NULL row on an empty table. This check gives that table its
+                ' first id, 1.
+                If IsDBNull(Dr("maxno")) Then
+                    Return 1
+                Else : Return Dr("maxno") + 1
+                End If
+            Else
+                Return (1)
             End If
-        Else
-            Return (1)
-        End If
+        Finally
+            Dr.Close()
+        End Try
     End Function
 
     ''' <summary>
