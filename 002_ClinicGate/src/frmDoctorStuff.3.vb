@@ -54,6 +54,10 @@ Partial Public Class frmDoctorStuff
                 txtNPI.Text = .Rows(r).Cells(23).Value.ToString
             End With
         Catch ex As Exception
+            empID = 0
+            cmdEdit.Enabled = False
+            cmdDelete.Enabled = False
+            Exit Sub
         End Try
         ' A loaded row can be edited or deleted but not saved as a new record.
         cmdEdit.Enabled = True
@@ -159,7 +163,7 @@ Partial Public Class frmDoctorStuff
             Call State()
             ' Emp_StartDay subtracts 1 to undo the placeholder offset added when the row was
             ' loaded.
-            Sql = "update EMPLOYEES set emp_title='" & GetItemData(cmbTitle, -1) & "',emp_firstname=@FirstName,emp_lastname=@LastName,emp_designation ='" & GetItemData(cmbDesignation, -1) & "',emp_dept ='" & GetItemData(cmbSpeciality, -1) & "',emp_docdept=" & GetItemData(cmbdepartment, -1) & ", emp_degree =@Degree,emp_starttime ='" & Me.dtpStartTime.Value & "',emp_closetime ='" & Me.dtpClosingTime.Value & "',emp_appointment ='" & Me.cmbAppontment.SelectedIndex & "',emp_dayoff ='" & DayOff & "',emp_Break_from=@BreakFrom,emp_Break_to=@BreakTo,Emp_StartDay = " & Me.CmbWSDay.SelectedIndex - 1 & ",Emp_SSN =@SSN,Emp_email=@Email,Emp_JoiningDate='" & Format(Me.DTPJoin.Value, LocalFormat) & "',Emp_NPI=@NPI where empId=" & empID & ""
+            Sql = "update EMPLOYEES set emp_title='" & GetItemData(cmbTitle, -1) & "',emp_firstname=@FirstName,emp_lastname=@LastName,emp_designation ='" & GetItemData(cmbDesignation, -1) & "',emp_dept ='" & GetItemData(cmbSpeciality, -1) & "',emp_docdept=" & GetItemData(cmbdepartment, -1) & ", emp_degree =@Degree,emp_starttime =@StartTime,emp_closetime =@CloseTime,emp_appointment ='" & Me.cmbAppontment.SelectedIndex & "',emp_dayoff ='" & DayOff & "',emp_Break_from=@BreakFrom,emp_Break_to=@BreakTo,Emp_StartDay = " & Me.CmbWSDay.SelectedIndex - 1 & ",Emp_SSN =@SSN,Emp_email=@Email,Emp_JoiningDate='" & Format(Me.DTPJoin.Value, LocalFormat) & "',Emp_NPI=@NPI where empId=" & empID & ""
 
 
             cmd.CommandText = Sql
@@ -169,6 +173,8 @@ Partial Public Class frmDoctorStuff
             cmd.Parameters.Add(New MySqlParameter("@FirstName", Me.txtFirstname.Text))
             cmd.Parameters.Add(New MySqlParameter("@LastName", Me.txtLastName.Text))
             cmd.Parameters.Add(New MySqlParameter("@Degree", Me.txtDegree.Text))
+            cmd.Parameters.Add(New MySqlParameter("@StartTime", Me.dtpStartTime.Value))
+            cmd.Parameters.Add(New MySqlParameter("@CloseTime", Me.dtpClosingTime.Value))
             cmd.Parameters.Add(New MySqlParameter("@BreakFrom", Me.CmbFrom.Text))
             cmd.Parameters.Add(New MySqlParameter("@BreakTo", Me.CmbTo.Text))
             cmd.Parameters.Add(New MySqlParameter("@SSN", Trim(Me.TxtSSN.Text)))
