@@ -145,6 +145,9 @@ Partial Public Class frmDoctorStuff
                 txtname.Text = .Rows(i).Cells(1).Value.ToString
                 Dtpickerfrom.Value = .Rows(i).Cells(2).Value
                 Dtpickerto.Value = .Rows(i).Cells(3).Value
+                For k = 0 To clbDoctors.Items.Count - 1
+                    clbDoctors.SetItemChecked(k, False)
+                Next
                 ' ApplyTo is saved with a comma after every id, so splitting "3,7," gives "3", "7"
                 ' and a final empty part, which the loop skips.
                 Dim field() = Split(.Rows(i).Cells(4).Value, ",")
