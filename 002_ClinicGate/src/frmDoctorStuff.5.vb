@@ -44,12 +44,12 @@ Partial Public Class frmDoctorStuff
         ds.Tables.Clear()
         Sql = "Select Employees.empId,Employees.emp_firstname+' '+Employees.emp_lastname as DoctorName,Employees.emp_mobileno,Employees.emp_firstname,Employees.emp_lastname from Employees "
 
-        ' With a blank search box there is no where clause, so every Employees row is listed,
-        ' sorted by first name in descending order.
+        ' With a blank search box the where clause only limits rows to ids in All_Doctors, so
+        ' every doctor is listed, sorted by first name in descending order.
         If cmdwh <> "" Then
             Sql = Sql & " where (" & cmdwh & ") ORDER BY Employees.emp_firstname"
         Else
-            Sql = Sql & " ORDER BY Employees.emp_firstname Desc"
+            Sql = Sql & " where Employees.empId in (" & All_Doctors & ") ORDER BY Employees.emp_firstname Desc"
         End If
 
         ' OleDb binds ? placeholders by position, not by name. The values must be added in the
@@ -268,7 +268,7 @@ Partial Public Class frmDoctorStuff
             Err.Clear()
         End If
         State()
-        If Dr.IsClosed Then
+        If Not Dr.IsClosed Then
             Dr.Close()
         End If
 
