@@ -174,7 +174,11 @@ Public Class FrmHosptal
 
             End If
 
-            LoadCombo(CmbRoom, "Rooms", "SELECT Rooms.Room_Id AS Code, Rooms.Room_Name AS name FROM ((Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID) INNER JOIN Rooms ON Wards.Ward_Id = Rooms.Ward_Id Where Floors.Floor_ID=" & GetItemData(CmbFloor) & " GROUP BY  Rooms.Room_Id, DoctorDepartments.Department, Floors.Floor_Name, Wards.Ward_Name, Rooms.Room_Name,  Wards.Ward_Id, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
+            If CmbDepartment.SelectedIndex = 0 Then
+                LoadCombo(CmbRoom, "Rooms", "SELECT Rooms.Room_Id AS Code, Rooms.Room_Name AS name FROM ((Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID) INNER JOIN Rooms ON Wards.Ward_Id = Rooms.Ward_Id Where Floors.Floor_ID=" & GetItemData(CmbFloor) & " GROUP BY  Rooms.Room_Id, DoctorDepartments.Department, Floors.Floor_Name, Wards.Ward_Name, Rooms.Room_Name,  Wards.Ward_Id, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
+            Else
+                LoadCombo(CmbRoom, "Rooms", "SELECT Rooms.Room_Id AS Code, Rooms.Room_Name AS name FROM ((Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID) INNER JOIN Rooms ON Wards.Ward_Id = Rooms.Ward_Id Where Floors.Floor_ID=" & GetItemData(CmbFloor) & " and DoctorDepartments.ID=" & GetItemData(CmbDepartment) & " GROUP BY  Rooms.Room_Id, DoctorDepartments.Department, Floors.Floor_Name, Wards.Ward_Name, Rooms.Room_Name,  Wards.Ward_Id, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
+            End If
         End If
         Err.Clear()
     End Sub
@@ -280,6 +284,9 @@ Public Class FrmHosptal
             SelectCombo(CmbWard, GrdBed.Rows(Rwo).Cells(7).Value)
             SelectCombo(CmbRoom, GrdBed.Rows(Rwo).Cells(1).Value)
         Catch ex As Exception
+            CmdEdit.Enabled = False
+            CmdDelete.Enabled = False
+            Exit Sub
         End Try
         CmdEdit.Enabled = True
         CmdDelete.Enabled = True
@@ -674,6 +681,9 @@ Public Class FrmHosptal
         Floor_Id = 0
         TxtFloor.Text = ""
         LoadCombo(CmbFloor, "Floors", "SELECT Floors.Floor_Id as Code, Floors.Floor_Name as name FROM Floors ", "--Select-")
+        LoadCombo(CmbWard, "Wards", "SELECT Wards.Ward_Id AS Code, Wards.Ward_Name AS name FROM (Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID GROUP BY Wards.Ward_Id, Wards.Ward_Name, DoctorDepartments.Department, Floors.Floor_Name, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
+        LoadCombo(CmbRoom, "Rooms", "SELECT Rooms.Room_Id AS Code, Rooms.Room_Name AS name FROM ((Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID) INNER JOIN Rooms ON Wards.Ward_Id = Rooms.Ward_Id GROUP BY Rooms.Room_Id, Rooms.Room_Name, DoctorDepartments.Department, Floors.Floor_Name, Wards.Ward_Name, Wards.Ward_Id, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
+        FillGrid(SQLBeds, "Beds", GrdBed)
     End Sub
 
     Private Sub PicDelWard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicDelWard.Click
