@@ -19,6 +19,7 @@ Partial Public Class frmPatFile
         Dim countunt 'for updating the list of diseases for each patient
         Dim diseaseinsert As String
         diseaseinsert = ""
+        Dim retryInsert As Boolean = False 'true only while the first insert runs
         Dim Validated As Boolean = True 'see if nothing was empty
         ' TextValidation runs before any database access, so a failure here skips even the
         ' record-count queries.
@@ -270,7 +271,9 @@ Partial Public Class frmPatFile
 
             End If
 
+            retryInsert = True
             cmd.ExecuteNonQuery()
+            retryInsert = False
             cmd.Parameters.Clear()
 
             ' The new patient's id is taken as the largest patientId right after the insert. The
@@ -303,11 +306,12 @@ Partial Public Class frmPatFile
             gridView()
 
         Catch ex As Exception
-            ' This runs when anything in the Try block throws, including the photo-list build, the
-            ' insert, the id lookup, the disease rows and the grid refresh. It repeats the insert
+            ' This retries only when the first patient_details insert itself throws; any other
+            ' exception in the Try block is rethrown. It repeats the insert
             ' with four more columns (RelationId, Other_StatusId, Patient_Schools,
             ' Patient_InsuPlan) and the same positional binding rule. An exception raised in this
             ' block is not caught here and leaves the method.
+            If Not retryInsert Then Throw
             State()
             If diseaseinsert = "" Then
                 cmd.CommandText = "insert into patient_details(patient_title,patient_firstname,patient_lastname,patient_mi,patient_regno,patient_phone,patient_fax,patient_mobile,patient_sex,patient_doctor,patient_entrydate,patient_dob,patient_address1,patient_address2,patient_zip,patient_city,patient_state,patient_country,patient_nationality,patient_email,patient_insurance,patient_insurance_no,patient_reference,patient_group,patient_medication,patient_disease,patient_genitic,patient_image,patinet_notes,patient_status,Patient_Marital,Patient_employeer,Patient_occupation,CompanyNo,SSN,RelationId,Other_StatusId,Patient_Schools,Patient_InsuPlan)values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,1,?,?,?,?,?,?,?,?,?)"
