@@ -20,9 +20,9 @@ Partial Public Class frmPatFile
         Gs_SelectionFormula = ""
         ' The date range spans whole days, from the start of Dtfrom's day to the last second of
         ' Dtto's day. With both pickers on the same day, every entry made on that day matches.
-        ' ToShortDateString follows the current culture, so the date order inside the literal
-        ' follows the machine's settings.
-        Fil2 = "#" & Dtfrom.Value.ToShortDateString & " 00:00:00#" : Fil1 = "#" & Dtto.Value.ToShortDateString & " 23:59:59 # "
+        ' The dates are written month-first in the invariant culture, as the literal expects,
+        ' whatever the machine's settings.
+        Fil2 = "#" & Dtfrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " 00:00:00#" : Fil1 = "#" & Dtto.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " 23:59:59 # "
         Me.Cursor = Cursors.WaitCursor : Fil3 = ""
         ' The patient filter needs both text in the search box and a non-zero patientId. Text with
         ' patientId 0 adds no patient clause.
