@@ -78,6 +78,11 @@ Partial Public Class frmPatFile
             Next
 
             State()
+            Sql = "delete * from invoices where inv_patientId =" & patientId
+            cmd.CommandText = Sql
+            cmd.ExecuteNonQuery()
+
+            State()
             Sql = "delete from Patient_Details where patientId=" & patientId
             cmd.CommandText = Sql
             cmd.ExecuteNonQuery()
@@ -187,12 +192,13 @@ Partial Public Class frmPatFile
     End Sub
 
     ''' <summary>
-    ''' SCond is a field that is only appended to here, and it is cleared only when a search finds
-    ''' nothing. It must be empty before each new search, or earlier conditions stay in the WHERE
+    ''' SCond is a field that is cleared at the start of each search and then only appended to
+    ''' here. It must be empty before each new search, or earlier conditions stay in the WHERE
     ''' clause.
     ''' </summary>
     Private Sub DO_Search()
         Gs_SelectionFormula = ""
+        SCond = ""
         ' This local hides the patientId field, so the doctor, group, insurer, sex and country ids
         ' read into it never change the selected patient.
         Dim patientId As Int32
