@@ -138,7 +138,6 @@ Partial Public Class frmPatFile
             clbDisease.Items.Clear()
             LoadCombo(clbDisease, "DISEASES", "select diseaseId as code,disease_name as name from DISEASES order by disease_name", "Select All", 0)
             txtdisease.Text = ""
-            PnlDisease.Visible = False
         End If
     End Sub
 
@@ -213,7 +212,8 @@ Partial Public Class frmPatFile
             cmd.CommandText = Sql
             Dim max As Integer
             ' The new id is the highest stored locationId plus one, e.g. 41 gives 42.
-            Dim code As Integer = CInt(cmd.ExecuteScalar)
+            Dim maxResult As Object = cmd.ExecuteScalar
+            Dim code As Integer = If(IsDBNull(maxResult), 0, CInt(maxResult))
             max = code + 1
             State()
             Sql = "Insert Into PATIENT_NATIONALITY(locationId,location)" & "Values(" & max & ",@location)"
@@ -303,7 +303,8 @@ Partial Public Class frmPatFile
             cmd.CommandText = Sql
             Dim max As Integer
             ' The new country id is the highest stored locationId plus one, e.g. 41 gives 42.
-            Dim code As Integer = CInt(cmd.ExecuteScalar)
+            Dim maxResult As Object = cmd.ExecuteScalar
+            Dim code As Integer = If(IsDBNull(maxResult), 0, CInt(maxResult))
             max = code + 1
             State()
             Sql = "Insert Into Country(locationId,location)" & "Values(" & max & ",@location)"
