@@ -22,6 +22,7 @@ Public Class frmPetLabTes
     Private searchtxt As String = ""
     Dim PatId As Integer = 0
     Dim PetId As Integer = 0
+    Dim sePatientId As Integer = 0
     Dim OwnerId As Integer = 0
     Dim VaccinationId As Integer = 0
     ''' <summary>
@@ -51,7 +52,7 @@ Public Class frmPetLabTes
         ApplyFormat(Dtfrom)
         ApplyFormat(Dtto)
         ' Setting these indexes fires their handlers, which run PASESR and PASESR1. With both text
-        ' boxes empty those handlers only reset patientId to 0.
+        ' boxes empty those handlers only reset patientId and sePatientId to 0.
         cmbpn.SelectedIndex = 1
         cmbrec.SelectedIndex = 1
         cmSebpn.SelectedIndex = 1
@@ -71,7 +72,7 @@ Public Class frmPetLabTes
     End Sub
     ''' <summary>
     ''' Returns the form to add mode. Clearing txtPatient and txtSePatient also fires their
-    ''' TextChanged handlers, which zero patientId and PatId.
+    ''' TextChanged handlers, which zero patientId, sePatientId and PatId.
     ''' </summary>
     Private Sub clearME()
         Pet_File_Id = 0
@@ -145,9 +146,9 @@ Public Class frmPetLabTes
     Sub gridView()
         wCond = ""
         ' The date range is always added, so wCond is never empty after this line and the "and"
-        ' branches below are the ones that run. The # literals use the current culture's short
-        ' date. Dtfrom and Dtto start at today, so the first load lists only today's tests.
-        wCond = " Pet_LabTest_File.Test_Date >=#" & Dtfrom.Value.ToShortDateString & "# and Pet_LabTest_File.Test_Date <=#" & Dtto.Value.ToShortDateString & "# "
+        ' branches below are the ones that run. The # literals are written month first, as the
+        ' database reads them. Dtfrom and Dtto start at today, so the first load lists only today's tests.
+        wCond = " Pet_LabTest_File.Test_Date >=#" & Dtfrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Pet_LabTest_File.Test_Date <=#" & Dtto.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
         If cmbSeDoctor.SelectedIndex > 0 Then
             If wCond = "" Then
                 wCond = "Pet_LabTest_File.EmployeeId=" & GetItemData(cmbSeDoctor, -1)
@@ -164,13 +165,13 @@ Public Class frmPetLabTes
                 wCond = wCond & " and Pet_LabTest_File.EmployeeId in (" & allEmp & ")"
             End If
         End If
-        ' The patient filter uses patientId, not the text. patientId is shared with the entry side
-        ' and holds whichever patient was picked last in either search grid or in gridPatMed.
+        ' The patient filter uses sePatientId, not the text. sePatientId holds the patient picked
+        ' in the search lookup.
         If Trim(txtSePatient.Text) <> "" Then
             If wCond = "" Then
-                wCond = "Pet_LabTest_File.Pet_Id=" & patientId
+                wCond = "Pet_LabTest_File.Pet_Id=" & sePatientId
             Else
-                wCond = wCond & " and Pet_LabTest_File.Pet_Id=" & patientId
+                wCond = wCond & " and Pet_LabTest_File.Pet_Id=" & sePatientId
             End If
         End If
         If CmbseTestType.SelectedIndex <> 0 Then
@@ -229,11 +230,10 @@ Public Class frmPetLabTes
         Catch ex As Exception
         End Try
 
-        ' The view is rebuilt from SelectQ each time the grid loads. It keeps the same filter and
-        ' the same Top 10 as the grid, but it has no ORDER BY, because the ORDER BY is added only
-        ' to cmd.CommandText. Anything that reads Pet_LabTest_File_View sees the last search that
-        ' was run.
-        cmd.CommandText = "Create View Pet_LabTest_File_View as " & SelectQ
+        ' The view is rebuilt from SelectQ each time the grid loads. It keeps the same filter as
+        ' the grid but not its Top 10, so it holds every matching row. Anything that reads
+        ' Pet_LabTest_File_View sees the last search that was run.
+        cmd.CommandText = "Create View Pet_LabTest_File_View as " & Replace(SelectQ, "SELECT Top 10 ", "SELECT ", 1, 1)
         cmd.ExecuteNonQuery()
 
     End Sub
@@ -792,12 +792,12 @@ Public Class frmPetLabTes
         PASESR1()
     End Sub
     ''' <summary>
-    ''' The search-side lookup. It writes the same patientId field as the entry side.
+    ''' The search-side lookup. It writes sePatientId, apart from the entry side's patientId.
     ''' </summary>
     Private Sub PASESR1()
         Dim N As Boolean = False
         Try
-            If Trim(txtSePatient.Text) = "" Then patientId = 0 : PatId = patientId : Exit Sub
+            If Trim(txtSePatient.Text) = "" Then sePatientId = 0 : PatId = sePatientId : Exit Sub
             N = IsNumeric(Trim(txtSePatient.Text))
             DataGridView1.DataSource = PatientSearch(N, cmSebpn.SelectedIndex, cmSebrec.SelectedIndex, Trim(txtSePatient.Text))
             With DataGridView1
@@ -863,7 +863,7 @@ Public Class frmPetLabTes
             With DataGridView1
                 .ReadOnly = True
                 Dim toTRoW As Integer = .CurrentCell.RowIndex
-                patientId = CInt(.Rows(toTRoW).Cells(0).Value)
+                sePatientId = CInt(.Rows(toTRoW).Cells(0).Value)
                 ' This fires PASESR1, which shows Panel1 again; the lines below hide it
                 ' afterwards.
                 txtSePatient.Text = .Rows(toTRoW).Cells(1).Value.ToString
