@@ -6,11 +6,12 @@ Public Class frmPetVaccination
     ''' </summary>
     Dim Pet_File_Id As Integer = 0, icd9ID As Integer, vis As Integer
     ''' <summary>
-    ''' patientId is shared by the entry box and the search box. Whichever result grid was clicked
-    ''' last sets it, and Save, Edit and the search filter all read it. Clearing either text box
-    ''' sets it back to 0.
+    ''' patientId holds the patient chosen in the entry box, and Save and Edit read it. SePatientId
+    ''' holds the patient chosen in the search box, and the search filter reads it. Changing the
+    ''' entry text or clearing the search text sets the matching id back to 0.
     ''' </summary>
     Dim patientId As Integer, PatNameLa As String
+    Dim SePatientId As Integer = 0
     Dim SelectQ As String, SelectQ1 As String, Cond As String, SearchOpt As Boolean, firstaLoadDoc As Boolean, firstaLoadPat As Boolean, SelectDoc As Boolean, SelectPat As Boolean
     Dim count As Integer
     Dim wCond As String = ""
@@ -74,6 +75,7 @@ Public Class frmPetVaccination
     Private Sub clearME()
         Pet_File_Id = 0
         patientId = 0
+        SePatientId = 0
         txtPatient.Text = ""
         txtSePatient.Text = ""
         pPoss.Visible = False
@@ -162,14 +164,14 @@ Public Class frmPetVaccination
                 wCond = wCond & " and Pet_Vaccination_File.EmployeeId in (" & Doctors_Ava.allEmp & ")"
             End If
         End If
-        ' The patient filter needs both non-empty text and a nonzero patientId. Text typed without
+        ' The patient filter needs both non-empty text and a nonzero SePatientId. Text typed without
         ' clicking a result row adds no patient condition.
         If txtSePatient.Text <> "" Then
-            If patientId <> 0 Then
+            If SePatientId <> 0 Then
                 If wCond = "" Then
-                    wCond = "Pet_Vaccination_File.Pet_Id=" & patientId
+                    wCond = "Pet_Vaccination_File.Pet_Id=" & SePatientId
                 Else
-                    wCond = wCond & " and Pet_Vaccination_File.Pet_Id=" & patientId
+                    wCond = wCond & " and Pet_Vaccination_File.Pet_Id=" & SePatientId
                 End If
             End If
         End If
@@ -221,7 +223,7 @@ Public Class frmPetVaccination
         End Try
         ' The view holds the current filter as literal values. cmdPrint calls gridView first, so
         ' the view matches the filter fields when the report form opens.
-        cmd.CommandText = "Create View Pet_Vaccination_File_View as " & SelectQ
+        cmd.CommandText = "Create View Pet_Vaccination_File_View as " & SelectQ.Replace("SELECT Top 10 ", "SELECT ")
         cmd.ExecuteNonQuery()
 
     End Sub
@@ -279,8 +281,8 @@ Public Class frmPetVaccination
                 Dim RRX As Int16 = .CurrentCell.RowIndex
                 Pet_File_Id = .Rows(RRX).Cells(0).Value.ToString
                 dtpDate.Value = CDate(.Rows(RRX).Cells(4).Value)
-                patientId = CInt(.Rows(RRX).Cells(7).Value)
                 txtPatient.Text = .Rows(RRX).Cells(1).Value.ToString
+                patientId = CInt(.Rows(RRX).Cells(7).Value)
                 SelectCombo(cmbDoctor, Val(IIf(IsDBNull(.Rows(RRX).Cells(5).Value), 0, .Rows(RRX).Cells(5).Value)), "")
                 ' Errors reading the row are swallowed. Any field after the failing cell keeps its
                 ' old value, and Edit and Delete are enabled below regardless.
@@ -343,9 +345,9 @@ Public Class frmPetVaccination
             Exit Sub
         End If
 
-        ' Only the text is checked here. The Pet_Id written is patientId, which is set by clicking
-        ' a row in the patient results and is not parsed from this text.
-        If Trim(txtPatient.Text) = "" Then
+        ' The text and patientId are checked here. The Pet_Id written is patientId, which is set by
+        ' clicking a row in the patient results and is not parsed from this text.
+        If Trim(txtPatient.Text) = "" Or patientId = 0 Then
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
             Exit Sub
@@ -402,7 +404,7 @@ Public Class frmPetVaccination
             End If
             Exit Sub
         End If
-        If Trim(txtPatient.Text) = "" Then
+        If Trim(txtPatient.Text) = "" Or patientId = 0 Then
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
             Exit Sub
@@ -577,9 +579,9 @@ Public Class frmPetVaccination
 
     Private Sub CmbOwner_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbOwner.SelectedIndexChanged
         If CmbOwner.SelectedIndex = 0 Then
-            LoadCombo(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & Doctors_Ava.allEmp & ") order by Pet_Name", "-Select-", 0)
+            LoadComboAdd(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & Doctors_Ava.allEmp & ") order by Pet_Name", "-Select-", "-Add New-", 0)
         Else
-            LoadCombo(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & Doctors_Ava.allEmp & ") and Pet_Owner_Id = " & GetItemData(CmbOwner, -1) & " order by Pet_Name", "-Select-", 0)
+            LoadComboAdd(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & Doctors_Ava.allEmp & ") and Pet_Owner_Id = " & GetItemData(CmbOwner, -1) & " order by Pet_Name", "-Select-", "-Add New-", 0)
         End If
     End Sub
 
@@ -598,7 +600,7 @@ Public Class frmPetVaccination
             frmPatFile.Show()
         ElseIf cmbPatient.SelectedIndex <> 0 Then
             State()
-            If Dr.IsClosed Then Dr.Close()
+            If Not Dr.IsClosed Then Dr.Close()
             cmd.CommandText = "Select * from PATIENT_DETAILS where patientId=" & GetItemData(cmbPatient, -1)
             Dr = cmd.ExecuteReader
             If Dr.Read Then
@@ -721,9 +723,9 @@ Public Class frmPetVaccination
         If VaccinationId = 0 Then Exit Sub
         If MsgBox(msgDeleteCo & ",Delete All Releated Data ", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, msgTitle) = MsgBoxResult.Yes Then
             State()
-            ' Rows in pet_Vaccination that use this vaccine are deleted before the vaccine itself,
+            ' Rows in Pet_Vaccination_File that use this vaccine are deleted before the vaccine itself,
             ' as the confirmation message warns.
-            Sql = "delete from pet_Vaccination where VaccinationId=" & VaccinationId
+            Sql = "delete from Pet_Vaccination_File where VaccinationId=" & VaccinationId
             cmd.CommandText = Sql
             cmd.ExecuteNonQuery()
 
@@ -740,6 +742,7 @@ Public Class frmPetVaccination
     End Sub
 
     Private Sub txtPatient_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPatient.TextChanged
+        patientId = 0
         PASESR()
     End Sub
     ''' <summary>
@@ -830,15 +833,16 @@ Public Class frmPetVaccination
                 Dim RRX As Integer = .CurrentCell.RowIndex
                 ' Column 0 is patientId. The patient's stored doctor, when present, is then
                 ' preselected in cmbDoctor.
-                patientId = .Rows(RRX).Cells(0).Value
-                ' Setting txtPatient.Text fires TextChanged, which reruns PASESR and shows the
-                ' popup again. The three hide lines below must stay after this assignment, or the
-                ' popup stays open.
+                Dim pickedId As Integer = .Rows(RRX).Cells(0).Value
+                ' Setting txtPatient.Text fires TextChanged, which zeroes patientId, reruns PASESR
+                ' and shows the popup again. The three hide lines below must stay after this
+                ' assignment, or the popup stays open.
                 txtPatient.Text = .Rows(RRX).Cells(1).Value.ToString
+                patientId = pickedId
                 Try
                     If patientId <> 0 Then
                         State()
-                        If Dr.IsClosed Then Dr.Close()
+                        If Not Dr.IsClosed Then Dr.Close()
                         cmd.CommandText = "Select * from patient_DETAILS where patientId=" & patientId
                         Dr = cmd.ExecuteReader
                         If Dr.Read Then
@@ -873,8 +877,8 @@ Public Class frmPetVaccination
         Dim patRegnochk As Boolean = False
         Try
             If Trim(txtSePatient.Text) = "" Then
-                ' Clearing the search box also resets the patientId that Save and Edit use.
-                patientId = Nothing
+                ' Clearing the search box also resets SePatientId, which the search filter uses.
+                SePatientId = Nothing
                 Exit Sub
             End If
             patRegnochk = IsNumeric(Trim(txtSePatient.Text))
@@ -948,7 +952,7 @@ Public Class frmPetVaccination
             With DataGridView1
                 .ReadOnly = True
                 Dim RRX As Integer = .CurrentCell.RowIndex
-                patientId = .Rows(RRX).Cells(0).Value
+                SePatientId = .Rows(RRX).Cells(0).Value
                 ' As in the entry box, assigning txtSePatient.Text reruns PASESR1 and reopens
                 ' Panel1. The hiding below has to come after it.
                 txtSePatient.Text = .Rows(RRX).Cells(1).Value.ToString
