@@ -220,7 +220,7 @@ Partial Public Class frmTreatment
         Dr = cmd.ExecuteReader()
         Dr.Read()
         If Dr.HasRows Then
-            While Dr.Read()
+            Do
                 Ins = Dr.Item("groupAll")
                 prI = Dr.Item("groupPercent")
                 ' Same rule as insurance: groupAll = 1 with a nonzero groupPercent selects
@@ -235,12 +235,13 @@ Partial Public Class frmTreatment
                         cbGroupsAll.Checked = True
                     End If
                 End If
-            End While
+            Loop While Dr.Read()
         Else
             ' No row for this group, so both modes are hidden and unchosen.
             txtGroPercent.Text = ""
             txtGroPrice.Visible = False
             txtGroPercent.Visible = False
+            rbGroPrice.Checked = False
             rbGroPercent.Checked = False
             cbGroupsAll.Checked = False
         End If
