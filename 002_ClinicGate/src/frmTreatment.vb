@@ -446,7 +446,7 @@ Partial Public Class frmTreatment
         & "inscompany = '" & rsInsuranceId & "',insPrice = @insPrice,insPercent = @insPercent," _
         & "insAll = '" & Trim(insAll) & "',gropCo = '" & rsGroupId & "',gropPrice = @gropPrice," _
         & "groupPercent = @groupPercent,groupAll = '" & groupsAll & "'," _
-        & "T_S_Id ='" & Mid(SPec, 1, (SPec.Length - 1)) & "',T_D_Id='" & Mid(Department, 1, (Department.Length - 1)) & "',Code=@Code, Ins=" & priceIns & ",Grp=" & PriceGro & _
+        & "T_S_Id ='" & Mid(SPec, 1, (SPec.Length - 1)) & "',T_D_Id='" & Mid(Department, 1, (Department.Length - 1)) & "',Code=@Code, Ins=" & priceIns.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",Grp=" & PriceGro.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
         ",Charge_Id=" & chargeType & ",Lab_Id=" & lab_Id & ",Vaccination_Id=" & vaccination_Id & ",Product_Id=" & product_Id & _
         ",Companies='" & Grp & "',Insurances='" & Ins & "' where treatId=" & treatmentID
 
