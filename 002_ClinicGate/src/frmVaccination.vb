@@ -60,6 +60,7 @@ Public Class frmVaccination
 
 
                 cmdEdit.Enabled = True
+                cmdDelete.Enabled = True
 
                 Call FormValidate(Me)
                 ' Save is turned off while a row is selected, so the name can only be renamed.
@@ -127,6 +128,17 @@ Public Class frmVaccination
             Exit Sub
         End If
         Call State()
+        ' Other names are compared as Save compares them: lower-cased with every space removed.
+        cmd.CommandText = "select Vaccination_name from Vaccination where VaccinationId<>" & VaccinationId
+        Dr = cmd.ExecuteReader
+        While Dr.Read
+            If LCase(Dr.Item("Vaccination_name").ToString).Replace(" ", "") = LCase(txtDisease.Text).Replace(" ", "") Then
+                Dr.Close()
+                MsgBox("This Vaccination Exist ", MsgBoxStyle.Information, Clinic)
+                Exit Sub
+            End If
+        End While
+        Dr.Close()
         Sql = "update Vaccination set Vaccination_name=@Vaccination_name where VaccinationId=" & VaccinationId
         cmd.CommandText = Sql
         ' cmd is shared with other screens, so parameters are cleared before use and again
