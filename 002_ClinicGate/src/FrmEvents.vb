@@ -283,9 +283,9 @@ Public Class FrmEvents
         End If
 
         Sql = "SELECT evid,ev_name,ev_alarm_date ,ev_alarm_time,ev_alarm_option,ev_notes,empid from events "
-        ' The #...# date literal is built from the short date of the current culture, and the
+        ' The #...# date literal is written month first, as the database reads it, and the
         ' listing always holds only events on the picked date.
-        cmd.CommandText = Sql & " where empId in (" & All_Doctors & ") and ev_alarm_date=#" & DtPicker.Value.ToShortDateString & "# " & mySql
+        cmd.CommandText = Sql & " where empId in (" & All_Doctors & ") and ev_alarm_date=#" & DtPicker.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# " & mySql
         ad.SelectCommand = cmd
         ad.Fill(ds, "events")
         cmd.Parameters.Clear()

@@ -299,7 +299,7 @@ Module RMadule
         End If
         Do While Dr.HasRows
             cmbBox.Items.Add(New MyList(IIf(IsDBNull(Dr("name")), "", Dr("name")), IIf(IsDBNull(Dr("code")), 0, Dr("code"))))
-            If Dr("code") = intValue Then
+            If Not IsDBNull(Dr("code")) AndAlso Dr("code") = intValue Then
                 d_value = cmbBox.Items.Count - 1
             End If
             If Not Dr.Read() Then

@@ -730,6 +730,8 @@ Public Class FrmHosptal
         Ward_Id = 0
         TxtWard.Text = ""
         LoadCombo(CmbWard, "Wards", "Select Ward_Id as Code,Ward_Name as name From Wards", "--Select--")
+        LoadCombo(CmbRoom, "Rooms", "Select Room_Id as Code,Room_Name as name From Rooms", "--Select--")
+        FillGrid(SQLBeds, "Beds", GrdBed)
     End Sub
 
     Private Sub CmdSaveRoom_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSaveRoom.Click
@@ -863,6 +865,7 @@ Public Class FrmHosptal
         Room_Id = 0
         TxtRoom.Text = ""
         LoadCombo(CmbRoom, "Rooms", "Select Room_Id as Code,Room_Name as name From Rooms", "--Select--")
+        FillGrid(SQLBeds, "Beds", GrdBed)
     End Sub
 #End Region
 #Region "Forms Led's Close"

@@ -255,8 +255,8 @@ Public Class frmPetLabTes
                 Dim r As Int16 = .CurrentCell.RowIndex()
                 Pet_File_Id = .Rows(r).Cells(0).Value.ToString
                 dtpDate.Value = .Rows(r).Cells(9).Value
-                patientId = CInt(.Rows(r).Cells(1).Value)
                 txtPatient.Text = .Rows(r).Cells(5).Value.ToString
+                patientId = CInt(.Rows(r).Cells(1).Value)
                 ' The doctor, then the type, then the test. Selecting the type reloads CmbTest
                 ' filtered by that type, so selecting the test first would be lost.
                 SelectCombo(cmbDoctor, Val(IIf(IsDBNull(.Rows(r).Cells(2).Value), 0, .Rows(r).Cells(2).Value)), "")
@@ -326,7 +326,7 @@ Public Class frmPetLabTes
         ' The fields are checked in the order patient, doctor, test type, test. Each failure marks
         ' only that control and exits, and Err.Clear drops the earlier marker, so at most one
         ' error shows at a time.
-        If Trim(txtPatient.Text) = "" Then
+        If Trim(txtPatient.Text) = "" Or patientId = 0 Then
 
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
@@ -348,8 +348,8 @@ Public Class frmPetLabTes
 
         Err.Clear()
         State()
-        ' patientId must already be set by picking a row in gridResult or gridPatMed. A non-empty
-        ' txtPatient does not guarantee that, because typing text alone never sets patientId.
+        ' patientId is set by picking a row in gridResult or gridPatMed, and typing in txtPatient
+        ' sets it back to 0, so the checks above stop a typed name that was not picked.
         Sql = "Insert Into Pet_LabTest_File(Pet_Id,EmployeeId,LabTesTypetId,LabTestId,Test_Date,LabTest_Result,LabTest_Normal) "
         ' Single quotes in the result and normal text are doubled so that they stay inside the SQL
         ' string literals. The date is written as text in LocalFormat.
@@ -389,7 +389,7 @@ Public Class frmPetLabTes
             End If
             Exit Sub
         End If
-        If Trim(txtPatient.Text) = "" Then
+        If Trim(txtPatient.Text) = "" Or patientId = 0 Then
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
             Exit Sub
@@ -606,9 +606,9 @@ Public Class frmPetLabTes
     ''' </summary>
     Private Sub CmbOwner_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbOwner.SelectedIndexChanged
         If CmbOwner.SelectedIndex = 0 Then
-            LoadCombo(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & allEmp & ") order by Pet_Name", "-Select-", 0)
+            LoadComboAdd(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & allEmp & ") order by Pet_Name", "-Select-", "-Add New-", 0)
         Else
-            LoadCombo(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & allEmp & ") and Pet_Owner_Id = " & GetItemData(CmbOwner, -1) & " order by Pet_Name", "-Select-", 0)
+            LoadComboAdd(cmbPatient, "PET_DETAILS", "select Pet_ID as code,Pet_Name as name from PET_DETAILS where Pet_Doctor in (" & allEmp & ") and Pet_Owner_Id = " & GetItemData(CmbOwner, -1) & " order by Pet_Name", "-Select-", "-Add New-", 0)
         End If
     End Sub
 
@@ -631,7 +631,7 @@ Public Class frmPetLabTes
             frmPatFile.Show()
         ElseIf cmbPatient.SelectedIndex <> 0 Then
             State()
-            If Dr.IsClosed Then Dr.Close()
+            If Not Dr.IsClosed Then Dr.Close()
             cmd.CommandText = "Select * from patient_DETAILS where patientId=" & GetItemData(cmbPatient, -1)
             Dr = cmd.ExecuteReader
             If Dr.Read Then
@@ -675,6 +675,7 @@ Public Class frmPetLabTes
         Label29.Visible = False : gridResult.Visible = False : pPoss.Visible = False
     End Sub
     Private Sub txtPatient_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPatient.TextChanged
+        patientId = 0
         PASESR()
     End Sub
 
@@ -761,15 +762,15 @@ Public Class frmPetLabTes
             With gridResult
                 .ReadOnly = True
                 Dim toTRoW As Integer = .CurrentCell.RowIndex
-                patientId = CInt(.Rows(toTRoW).Cells(0).Value)
-                ' Setting the text fires txtPatient_TextChanged, which reruns PASESR and shows
-                ' pPoss again. patientId is set before this line, and PASESR leaves it alone for
-                ' non-empty text.
+                Dim pickedId As Integer = CInt(.Rows(toTRoW).Cells(0).Value)
+                ' Setting the text fires txtPatient_TextChanged, which zeroes patientId, reruns
+                ' PASESR and shows pPoss again, so patientId is set after this line.
                 txtPatient.Text = .Rows(toTRoW).Cells(1).Value.ToString
+                patientId = pickedId
                 Try
                     If patientId <> 0 Then
                         State()
-                        If Dr.IsClosed Then Dr.Close()
+                        If Not Dr.IsClosed Then Dr.Close()
                         cmd.CommandText = "Select * from patient_DETAILS where patientId=" & patientId
                         Dr = cmd.ExecuteReader
                         If Dr.Read Then

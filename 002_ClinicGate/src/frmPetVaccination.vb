@@ -145,7 +145,7 @@ Public Class frmPetVaccination
         wCond = ""
         ' The date range is always applied, and both ends are inclusive. With From and To both on
         ' today, only records dated today pass.
-        wCond = " Pet_Vaccination_File.Vaccination_Date >=#" & Dtfrom.Value.ToShortDateString & "# and Pet_Vaccination_File.Vaccination_Date <=#" & Dtto.Value.ToShortDateString & "# "
+        wCond = " Pet_Vaccination_File.Vaccination_Date >=#" & Dtfrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Pet_Vaccination_File.Vaccination_Date <=#" & Dtto.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
         If cmbSeDoctor.SelectedIndex > 0 Then
             If wCond = "" Then
                 wCond = "Pet_Vaccination_File.EmployeeId=" & GetItemData(cmbSeDoctor, -1)
@@ -365,7 +365,7 @@ Public Class frmPetVaccination
         Err.Clear()
         State()
         ' Vaccination_Date is written as a quoted string in LocalFormat, while gridView compares
-        ' it against #...# literals built with ToShortDateString. Both must read back as the same
+        ' it against #...# literals written month first. Both must read back as the same
         ' day, or saved rows drop out of the date filter.
         cmd.CommandText = "Insert Into Pet_Vaccination_File(Pet_Id,EmployeeId,VaccinationId,Vaccination_Date) Values(" & patientId & "," & GetItemData(cmbDoctor, -1) & "," & GetItemData(CmbVaccination, -1) & ",'" & Format(dtpDate.Value, LocalFormat) & "')"
         cmd.ExecuteNonQuery()

@@ -81,9 +81,9 @@ Public Class frmVaccination
             Exit Sub
         End If
         Call State()
-        ' Rows in pet_Vaccination that point at this id are removed first, so no pet record is
+        ' Rows in Pet_Vaccination_File that point at this id are removed first, so no pet record is
         ' left pointing at a vaccination that no longer exists.
-        Sql = "delete from pet_Vaccination where VaccinationId=" & VaccinationId
+        Sql = "delete from Pet_Vaccination_File where VaccinationId=" & VaccinationId
         cmd.CommandText = Sql
         cmd.ExecuteNonQuery()
         Call State()
