@@ -144,6 +144,32 @@ Public Class ChargeTests
     End Sub
 
     <Fact>
+    Sub A_charge_with_a_fractional_insurer_price_is_saved_and_edited_on_a_decimal_comma()
+        Dim screen = OpenCharges()
+        MoSch.Access_Treatments = True
+        Dim culture = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Fill(screen)
+            screen.txtPrice.Text = "101"
+            screen.cbInsPrice.Checked = True
+            screen.ClbIns.SetItemChecked(0, True)
+            screen.rbInsPercent.Checked = True
+            screen.txtInsPercent.Text = "15"
+            Answer(DialogResult.No)
+            screen.cmdSave.PerformClick()
+            Assert.Equal({"85.85"}, Query("select round(Ins, 2) from Treatments").Select(Function(p) CDbl(p).ToString(Globalization.CultureInfo.InvariantCulture)))
+            ClickCell(screen.gridTreatment, 0)
+            screen.txtPrice.Text = "111"
+            screen.cmdEdit.PerformClick()
+            Assert.Equal({"94.35"}, Query("select round(Ins, 2) from Treatments").Select(Function(p) CDbl(p).ToString(Globalization.CultureInfo.InvariantCulture)))
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+            MoSch.Access_Treatments = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub A_picked_charge_keeps_its_specialties_after_another_department_filter()
         Dim main = Start()
         State()

@@ -101,6 +101,25 @@ Public Class LabAndEventTests
     End Sub
 
     <Fact>
+    Sub An_event_on_a_day_before_the_13th_is_listed_on_a_day_first_calendar()
+        Dim screen = Open(Of FrmEvents)(Start().mnuEvents)
+        MoSch.Access_Events = True
+        Dim culture = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            screen.DtPicker.Value = New Date(2026, 12, 5)
+            screen.TxtName.Text = "AUDIT"
+            screen.TxtNotes.Text = "ROOM 2"
+            screen.CmdSave.PerformClick()
+            screen.DtPicker.Value = New Date(2026, 12, 5)
+            Assert.Equal(1, screen.gridevent.Rows.Count)
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+            MoSch.Access_Events = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub The_days_events_are_saved_filtered_edited_deleted_and_printed()
         Dim screen = Open(Of FrmEvents)(Start().mnuEvents)
         MoSch.Access_Events = True

@@ -89,10 +89,13 @@ Public Class PatientTests
         Assert.Equal("", screen.txtFirstname.Text)
         Assert.True(screen.cmdSave.Enabled)
         ClickCell(screen.gridPatient, 0)
+        cmd.CommandText = "insert into invoices(inv_patientId) values(1)"
+        cmd.ExecuteNonQuery()
         Answer(DialogResult.Yes)
         screen.cmdDelete.PerformClick()
         Assert.Empty(Query("select patientId from PATIENT_DETAILS"))
         Assert.Empty(Query("select diseaseid from patient_diseases"))
+        Assert.Empty(Query("select inv_id from invoices"))
     End Sub
 
     <Fact>

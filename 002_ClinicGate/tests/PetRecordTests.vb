@@ -32,6 +32,12 @@ Public Class PetRecordTests
             screen.cmdSave.PerformClick()
             Assert.Equal("Cannot leave this Field blank", ErrorOn(screen, screen.txtPatient))
             Assert.Empty(Query("select Pet_File_Id from Pet_LabTest_File"))
+            PickPatient(screen.txtPatient, screen.gridResult, "SMI")
+            screen.CmbTestType.SelectedIndex = 1
+            screen.CmbTest.SelectedIndex = 1
+            screen.txtPatient.Text = "BEN"
+            screen.cmdSave.PerformClick()
+            Assert.Empty(Query("select Pet_File_Id from Pet_LabTest_File"))
         Finally
             MoSch.Access_Animal_LabTest = False
         End Try
@@ -111,6 +117,25 @@ Public Class PetRecordTests
     End Sub
 
     <Fact>
+    Sub A_vaccination_is_saved_for_the_patient_picked_in_the_entry_box_only()
+        Dim screen = Open(Of frmPetVaccination)(StartWithPatients().mnuPatientVaccination)
+        MoSch.Access_Animal_Vaccination = True
+        Try
+            screen.CmbVaccination.SelectedIndex = 1
+            PickPatient(screen.txtPatient, screen.gridResult, "SMI")
+            screen.txtPatient.Text = "BEN"
+            screen.cmdSave.PerformClick()
+            Assert.Equal("Cannot leave this Field blank", ErrorOn(screen, screen.txtPatient))
+            PickPatient(screen.txtPatient, screen.gridResult, "SMI")
+            PickPatient(screen.txtSePatient, screen.DataGridView1, "0777")
+            screen.cmdSave.PerformClick()
+            Assert.Equal({"1"}, Query("select Pet_Id from Pet_Vaccination_File").Select(Function(id) CStr(id)))
+        Finally
+            MoSch.Access_Animal_Vaccination = False
+        End Try
+    End Sub
+
+    <Fact>
     Sub Vaccine_names_are_added_and_deleted_from_the_patient_screen()
         Dim screen = Open(Of frmPetVaccination)(StartWithPatients().mnuPatientVaccination)
         MoSch.Access_Vaccination = True
@@ -121,9 +146,12 @@ Public Class PetRecordTests
             screen.cmdAdd.PerformClick()
             Assert.Contains("TETANUS", Names(screen.CmbVaccination))
             Pick(screen.CmbVaccination, "TETANUS")
+            cmd.CommandText = "insert into Pet_Vaccination_File(Pet_Id,EmployeeId,VaccinationId) values(1,1,2)"
+            cmd.ExecuteNonQuery()
             Answer(DialogResult.Yes)
             ClickOn(screen.PicDelete)
             Assert.Equal({"RABIES"}, Query("select Vaccination_name from Vaccination").Cast(Of String))
+            Assert.Empty(Query("select Pet_File_Id from Pet_Vaccination_File"))
         Finally
             MoSch.Access_Vaccination = False
         End Try

@@ -150,6 +150,22 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Sub A_holiday_picked_after_another_is_edited_with_only_its_own_doctors()
+        Dim screen = OpenStaff()
+        Save(screen, "MARY")
+        screen.TabControl1.SelectedIndex = 1
+        For Each doctor In {1, 2}
+            screen.txtname.Text = "DAY " & doctor
+            screen.clbDoctors.SetItemChecked(doctor, True)
+            screen.cmdholsave.PerformClick()
+        Next
+        ClickCell(screen.GrdHolidays, 0)
+        ClickCell(screen.GrdHolidays, 1)
+        screen.cmdholedit.PerformClick()
+        Assert.Equal({"DAY 1|1,", "DAY 2|2,"}, Query("select Holidays || '|' || ApplyTo from Holidays order by Holidays").Cast(Of String))
+    End Sub
+
+    <Fact>
     Sub A_doctors_locations_are_ticked_and_saved()
         Dim screen = OpenStaff()
         State()
