@@ -86,5 +86,7 @@ Public Class HospitalTests
         For Each table In {"Floors", "Wards", "Rooms", "Beds"}
             Assert.Empty(Query("select * from " & table))
         Next
+        Assert.Equal(0, screen.GrdBed.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal({"Select"}, Names(screen.CmbWard).Concat(Names(screen.CmbRoom)).Distinct())
     End Sub
 End Class
