@@ -681,8 +681,6 @@ Public Class FrmHosptal
         Floor_Id = 0
         TxtFloor.Text = ""
         LoadCombo(CmbFloor, "Floors", "SELECT Floors.Floor_Id as Code, Floors.Floor_Name as name FROM Floors ", "--Select-")
-        LoadCombo(CmbWard, "Wards", "SELECT Wards.Ward_Id AS Code, Wards.Ward_Name AS name FROM (Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID GROUP BY Wards.Ward_Id, Wards.Ward_Name, DoctorDepartments.Department, Floors.Floor_Name, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
-        LoadCombo(CmbRoom, "Rooms", "SELECT Rooms.Room_Id AS Code, Rooms.Room_Name AS name FROM ((Wards INNER JOIN Floors ON Wards.Floor_Id = Floors.Floor_Id) INNER JOIN DoctorDepartments ON Wards.DepartmentId = DoctorDepartments.ID) INNER JOIN Rooms ON Wards.Ward_Id = Rooms.Ward_Id GROUP BY Rooms.Room_Id, Rooms.Room_Name, DoctorDepartments.Department, Floors.Floor_Name, Wards.Ward_Name, Wards.Ward_Id, Floors.Floor_Id, DoctorDepartments.ID ", "-Select-")
         FillGrid(SQLBeds, "Beds", GrdBed)
     End Sub
 
@@ -730,7 +728,6 @@ Public Class FrmHosptal
         Ward_Id = 0
         TxtWard.Text = ""
         LoadCombo(CmbWard, "Wards", "Select Ward_Id as Code,Ward_Name as name From Wards", "--Select--")
-        LoadCombo(CmbRoom, "Rooms", "Select Room_Id as Code,Room_Name as name From Rooms", "--Select--")
         FillGrid(SQLBeds, "Beds", GrdBed)
     End Sub
 
