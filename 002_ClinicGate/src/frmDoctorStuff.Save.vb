@@ -394,7 +394,7 @@ Partial Public Class frmDoctorStuff
         Sql = "select Max(empid) as Emp_Id From EMPLOYEES"
         cmd.CommandText = Sql
         newEmpId = cmd.ExecuteScalar
-        Sql = "Select * from Rights"
+        Sql = "Select * from Rights where rightsId = 47"
         cmd.CommandText = Sql
         Dr = cmd.ExecuteReader
         Dr.Read()

@@ -35,6 +35,7 @@ Public Class StaffTests
     <Fact>
     Sub A_new_doctor_is_saved_after_the_Basic_question_and_joins_the_doctors()
         Dim screen = OpenStaff()
+        Query("insert into Rights(rightsId,All_Doctors) values(1,'9')")
         Save(screen, "MARY")
         Assert.Contains("The number of doctors in this version is only one doctor!, Would you like to register your version now?!", Messages)
         Assert.Contains("Your data Saved successfully !!!", Messages)
