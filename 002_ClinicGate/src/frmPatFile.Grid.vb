@@ -169,6 +169,11 @@ Partial Public Class frmPatFile
                         Else
                             SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
                         End If
+                        If Gs_SelectionFormula = "" Then
+                            Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+                        Else
+                            Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+                        End If
                     End If
                     Sql = "SELECT TOP 50 Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _
                     "Patient_Details.patient_lastname AS PatientNameo, Patient_Details.patient_regno, Patient_Details.patient_phone, " & _
@@ -219,6 +224,11 @@ Partial Public Class frmPatFile
                             SParam = "  patient_entrydate between " & Fil2 & " And " & Fil1
                         Else
                             SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
+                        End If
+                        If Gs_SelectionFormula = "" Then
+                            Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+                        Else
+                            Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
                         End If
                     End If
                     Sql = "SELECT Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _
@@ -274,6 +284,11 @@ Partial Public Class frmPatFile
                         SParam = "  patient_entrydate between " & Fil2 & " And " & Fil1
                     Else
                         SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
+                    End If
+                    If Gs_SelectionFormula = "" Then
+                        Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+                    Else
+                        Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
                     End If
                 End If
                 Sql = "SELECT Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _

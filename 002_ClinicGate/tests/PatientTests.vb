@@ -183,6 +183,7 @@ Public Class PatientTests
         Application.DoEvents()
         Dim report = Application.OpenForms.OfType(Of frmReport)().Single()
         Assert.Contains("Report: crptPatFileStateName.rpt", report.rptViewer.ReportText)
+        Assert.Contains("{PATIENT_DETAILS.patient_entrydate} >=#", report.rptViewer.ReportText)
         screen.cmbGroupBy.SelectedIndex = 1
         screen.cmdPriList.PerformClick()
         Application.DoEvents()
