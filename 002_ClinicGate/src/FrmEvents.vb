@@ -173,7 +173,9 @@ Public Class FrmEvents
             Dr.Read()
 
         Catch ex As Exception
-
+            CmdEdit.Enabled = False
+            CmdDelete.Enabled = False
+            Exit Sub
         End Try
 
 
