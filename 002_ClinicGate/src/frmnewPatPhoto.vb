@@ -32,6 +32,9 @@ Public Class frmnewPatPhoto
     ''' </summary>
     Dim i As Integer = 0
 
+    ''' <summary>
+    ''' Patient picked in the lower filter grid (gridsepat); gridview filters on it.
+    ''' </summary>
     Private paientid As Integer
     Private doctorid As Integer
     Dim PICPath As String
@@ -382,7 +385,7 @@ Public Class frmnewPatPhoto
 
         State()
         Dr.Close()
-        cmd.CommandText = "select Rxphotos.patientId from Rxphotos where patientId=" & GetItemData(cmbPatient, -1) & " and doctorid=" & GetItemData(cmbdoctor, -1)
+        cmd.CommandText = "select Rxphotos.patientId from Rxphotos where patientId=" & patientid & " and doctorid=" & GetItemData(cmbdoctor, -1)
         Dr = cmd.ExecuteReader
         ' One row per patient and doctor; more photos for that pair go through Edit.
         If Dr.Read Then
@@ -427,7 +430,7 @@ Public Class frmnewPatPhoto
         cmd.CommandText = "insert into Rxphotos(patientId,Photo_dt,Notes,photopath,doctorid)values('" & patientid & "','" & Format(dtpDate.Value, LocalFormat) & "',?, ?,'" & GetItemData(cmbdoctor, -1) & "')"
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("?", Trim(txtNotes.Text))
-        cmd.Parameters.AddWithValue("?", PICPath & doctorid & " \ " & cmbPatient.Text & " ")
+        cmd.Parameters.AddWithValue("?", PICPath & doctorid & "'\" & cmbPatient.Text)
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
 
@@ -500,7 +503,7 @@ Public Class frmnewPatPhoto
         cmd.CommandText = Sql
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("?", Trim(txtNotes.Text))
-        cmd.Parameters.AddWithValue("?", PICPath & doctorid & " \ " & cmbPatient.Text & " ")
+        cmd.Parameters.AddWithValue("?", PICPath & GetItemData(cmbdoctor, -1) & "'\" & cmbPatient.Text)
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
 
@@ -551,9 +554,7 @@ Public Class frmnewPatPhoto
         Dim FergP As Boolean = False
         Try
             If Trim(txtsepat.Text) = "" Then
-                ' patientid is shared with the entry search, so emptying either box zeroes it for
-                ' both.
-                patientid = 0
+                paientid = 0
 
                 Exit Sub
             Else
@@ -638,7 +639,7 @@ Public Class frmnewPatPhoto
             With gridsepat
                 .ReadOnly = True
                 row = .CurrentCell.RowIndex
-                patientid = CInt(.Rows(row).Cells(0).Value)
+                paientid = CInt(.Rows(row).Cells(0).Value)
                 ' Setting the text fires PASESR1, which shows panpat again, so the hides below
                 ' must follow it.
                 txtsepat.Text = .Rows(row).Cells(1).Value.ToString
@@ -666,13 +667,13 @@ Public Class frmnewPatPhoto
             End If
         End If
 
-        ' Filters on patientid whenever this box has text, even if no row was picked; patientid is
+        ' Filters on paientid whenever this box has text, even if no row was picked; paientid is
         ' then whatever it holds, 0 after an emptied box.
         If txtsepat.Text <> "" Then
             If wCond = "" Then
-                wCond = "Rxphotos.patientId=" & patientid
+                wCond = "Rxphotos.patientId=" & paientid
             Else
-                wCond = wCond & " and Rxphotos.patientId=" & patientid
+                wCond = wCond & " and Rxphotos.patientId=" & paientid
             End If
         End If
 
@@ -834,10 +835,11 @@ Public Class frmnewPatPhoto
         If lvImgs.Items.Count > 0 Then
             If lvImgs.SelectedItems.Count > 0 Then
                 If MsgBox("Are you sure to Delete Selected Image(s) ?", MsgBoxStyle.YesNo, msgTitle) = MsgBoxResult.Yes Then
-                    ' Removing single items leaves allPathPhot unchanged; only the clear-all
-                    ' branch empties it.
+                    ' Each removed item's path is taken out of allPathPhot, so Save does not
+                    ' copy it.
                     For Each lvItem In lvImgs.SelectedItems
                         lvImgs.Items.Remove(lvItem)
+                        allPathPhot = Join(Array.FindAll(Split(allPathPhot, ","), Function(f) Not f.EndsWith(IO.Path.DirectorySeparatorChar & Split(lvItem.Text, vbNewLine)(0))), ",")
                     Next
                 End If
             Else

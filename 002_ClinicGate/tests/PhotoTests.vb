@@ -50,10 +50,13 @@ Public Class PhotoTests
             screen.txtPatient.Text = "SMI"
             ClickCell(screen.gridResult, 0)
             Assert.Equal("ANNA SMITH", screen.txtPatient.Text)
+            screen.txtsepat.Text = "JON"
+            ClickCell(screen.gridsepat, 0)
             screen.cmbdoctor.SelectedIndex = 2
             screen.txtNotes.Text = "CHEST X-RAY"
             screen.cmdSave.PerformClick()
             Assert.Equal({"1|1|CHEST X-RAY"}, Query("select patientId || '|' || doctorid || '|' || Notes from Rxphotos").Cast(Of String))
+            Assert.True(IO.Directory.Exists(CStr(Query("select photopath from Rxphotos").Single())))
             Assert.True(IO.Directory.Exists(FolderOf("ANNA SMITH")))
             screen.Button2.PerformClick()
             Assert.Equal(1, screen.gridPatPhoto.Rows.Count)
@@ -63,6 +66,7 @@ Public Class PhotoTests
             screen.txtNotes.Text = "HAND X-RAY"
             screen.cmdedit2.PerformClick()
             Assert.Equal({"HAND X-RAY"}, Query("select Notes from Rxphotos").Cast(Of String))
+            Assert.True(IO.Directory.Exists(CStr(Query("select photopath from Rxphotos").Single())))
             ClickCell(screen.gridPatPhoto, 0)
             screen.Button1.PerformClick()
             Assert.Contains("Cannot found Images Path.", Messages)
@@ -85,6 +89,13 @@ Public Class PhotoTests
             SaveFor(screen, "SMI")
             Assert.True(IO.File.Exists(IO.Path.Combine(FolderOf("ANNA SMITH"), "null.jpg")))
             Assert.Single(Query("select rxid from Rxphotos"))
+            FileToPick = IO.Path.Combine(appPath, "Images", "null.jpg")
+            screen.cmdimport.PerformClick()
+            screen.lvImgs.Items(0).Selected = True
+            Answer(DialogResult.Yes)
+            screen.cmdClearList.PerformClick()
+            SaveFor(screen, "JON")
+            Assert.False(IO.File.Exists(IO.Path.Combine(FolderOf("BEN JONES"), "null.jpg")))
         Finally
             MoSch.Access_XRay = False
         End Try
@@ -104,7 +115,10 @@ Public Class PhotoTests
             Assert.Contains("The Patient already exists", Messages)
             Assert.Equal(2, Query("select rxid from Rxphotos").Count)
             screen.cmdClear.PerformClick()
+            screen.txtsepat.Text = "JON"
+            ClickCell(screen.gridsepat, 0)
             screen.Button2.PerformClick()
+            Assert.Equal(1, screen.gridPatPhoto.Rows.Count)
             ClickCell(screen.gridPatPhoto, screen.gridPatPhoto.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = "BEN JONES").Index)
             screen.cmdDelete.PerformClick()
             Assert.False(IO.Directory.Exists(FolderOf("BEN JONES")))
