@@ -371,7 +371,7 @@ Public Class frmnewPatPhoto
 
         doctorid = GetItemData(cmbdoctor, -1)
 
-        If Trim(txtPatient.Text) = "" Then
+        If Trim(txtPatient.Text) = "" Or patientid = 0 Then
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
             Exit Sub
@@ -459,7 +459,7 @@ Public Class frmnewPatPhoto
         edit()
     End Sub
     Sub edit()
-        If Trim(txtPatient.Text) = "" Then
+        If Trim(txtPatient.Text) = "" Or patientid = 0 Then
             Err.SetError(txtPatient, "Cannot leave this Field blank")
             txtPatient.Focus()
             Exit Sub

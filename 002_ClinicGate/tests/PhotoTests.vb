@@ -36,6 +36,9 @@ Public Class PhotoTests
         Try
             screen.cmdSave.PerformClick()
             Assert.Equal("Cannot leave this Field blank", ErrorOn(screen, screen.txtPatient))
+            screen.txtPatient.Text = "SMI"
+            screen.cmbdoctor.SelectedIndex = 2
+            screen.cmdSave.PerformClick()
             Assert.Empty(Query("select rxid from Rxphotos"))
         Finally
             MoSch.Access_XRay = False
