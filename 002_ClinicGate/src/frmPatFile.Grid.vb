@@ -169,11 +169,6 @@ Partial Public Class frmPatFile
                         Else
                             SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
                         End If
-                        If Gs_SelectionFormula = "" Then
-                            Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
-                        Else
-                            Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
-                        End If
                     End If
                     Sql = "SELECT TOP 50 Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _
                     "Patient_Details.patient_lastname AS PatientNameo, Patient_Details.patient_regno, Patient_Details.patient_phone, " & _
@@ -224,11 +219,6 @@ Partial Public Class frmPatFile
                             SParam = "  patient_entrydate between " & Fil2 & " And " & Fil1
                         Else
                             SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
-                        End If
-                        If Gs_SelectionFormula = "" Then
-                            Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
-                        Else
-                            Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
                         End If
                     End If
                     Sql = "SELECT Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _
@@ -285,11 +275,6 @@ Partial Public Class frmPatFile
                     Else
                         SParam = SParam & " AND patient_entrydate between " & Fil2 & " And " & Fil1
                     End If
-                    If Gs_SelectionFormula = "" Then
-                        Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
-                    Else
-                        Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
-                    End If
                 End If
                 Sql = "SELECT Patient_Details.patientId, Patient_Details.patient_regno, Titles.Title+Patient_Details.patient_firstname+' '+" & _
             "Patient_Details.patient_lastname AS PatientNameo, Patient_Details.patient_regno, Patient_Details.patient_phone, " & _
@@ -313,6 +298,15 @@ Partial Public Class frmPatFile
             End If
         End If
 
+        ' The report covers the same entry dates as the grid: each search branch above adds the
+        ' date range to SParam when it is not the first load and no patient is named.
+        If FLoad = False And Trim(txtSePatient.Text) = "" Then
+            If Gs_SelectionFormula = "" Then
+                Gs_SelectionFormula = "{PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+            Else
+                Gs_SelectionFormula = Gs_SelectionFormula & " and {PATIENT_DETAILS.patient_entrydate} >=" & Fil2 & " and {PATIENT_DETAILS.patient_entrydate} <=" & Fil1
+            End If
+        End If
         ' Sorting by descending id means TOP n returns the n highest patientIds. The whole of
         ' SParam is wrapped in one pair of parentheses ahead of ORDER BY.
         If SParam <> "" Then
